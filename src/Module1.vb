@@ -1,0 +1,98 @@
+Imports System
+Imports System.Windows.Forms
+Imports System.Drawing
+Imports System.Drawing.Printing
+Module Module1
+    Public Enum Registration
+        FreeTrial = 0
+        Registered = 1
+        Expired = 2
+    End Enum
+    Public Enum TransmissionType
+        FreeTrialRegistration = 0
+        Email = 1
+        UpgradeRegistration = 2
+    End Enum
+    ''' <summary>
+    ''' Values start at 1 and pair by pay period: odd is Single, even is Married.
+    ''' </summary>
+    Public Enum aWHTable
+        SingleDaily = 1
+        MarriedDaily = 2
+        SingleWeekly = 3
+        MarriedWeekly = 4
+        SingleBiweekly = 5
+        MarriedBiweekly = 6
+        SingleSemimonthly = 7
+        MarriedSemimonthly = 8
+        SingleMonthly = 9
+        MarriedMonthly = 10
+    End Enum
+    Public Structure anEmail
+        Dim Name As String
+        Dim Email As String
+        Dim Business As String
+        Dim Employees As String
+        Dim Comments As TextBox
+    End Structure
+    Public Structure QtrTotals
+        Dim Gross As Double
+        Dim Tips As Double
+        Dim Fed As Double
+        Dim SS As Double
+        Dim AEIC As Double
+        Dim Medicare As Double
+        Dim SSPerc As Double
+        Dim MedPerc As Double
+        Dim YearGross As Double
+        Dim NoEmployees As Integer
+    End Structure
+    Public InstallationFile As String = "C:\Program Files\EzWagezSetupFiles"
+    Public curEmail As anEmail
+    Public WHTable As aWHTable
+    Public MyStat As SystemStatus
+    Public curQtrTotals As QtrTotals
+    Private WithEvents PD As PrintDocument
+    Private pimage As Image
+    Public Sub PrintScreen(ByVal Settings As PrinterSettings)
+        Dim iData As IDataObject
+        Try
+            Application.DoEvents()
+            ' Alt+PrintScreen copies only the active window to the clipboard; the DoEvents calls
+            ' around it let the keystroke be handled before the clipboard is read.
+            SendKeys.Send("%{PRTSC}")
+            Application.DoEvents()
+            iData = Clipboard.GetDataObject()
+            pimage = iData.GetData(DataFormats.Bitmap)
+            Application.DoEvents()
+            PD = New PrintDocument
+            PD.PrinterSettings = Settings
+            PD.Print()
+        Catch er As Exception
+            MsgBox(er.Message)
+        End Try
+    End Sub
+    Private Sub PD_PrintPage(ByVal sender As Object, _
+    ByVal e As System.Drawing.Printing.PrintPageEventArgs) _
+    Handles PD.PrintPage
+        Dim ULCorner As PointF
+        ULCorner = New PointF(0, 0)
+        ' The capture is drawn once at its own size from the page's top-left corner; HasMorePages
+        ' is never set, so one page prints.
+        e.Graphics.DrawImage(pimage, ULCorner)
+    End Sub
+    'CallProcess Subroutine: runs the program at the given path and waits for it to exit
+    Public Sub CallProcess(ByVal path As String)
+        Dim proc As New System.Diagnostics.Process
+        Try
+            proc.StartInfo.FileName = path
+            proc.Start()
+            ' This blocks the calling thread, so the UI stays unresponsive until the started
+            ' program exits.
+            proc.WaitForExit()
+            proc.Close()
+        Catch er As Exception
+            MsgBox(er.Message)
+        End Try
+    End Sub 'end CallProcess Subroutine
+End Module
