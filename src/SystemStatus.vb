@@ -104,7 +104,7 @@ Public Class SystemStatus
 
         If InternalInfo.Code1.Length = 0 Then
             If InternalInfo.STatus = Registration.FreeTrial Then
-                If DateDiff(DateInterval.Day, InternalInfo.DateStarted, Now) < 0 Then
+                If DateDiff(DateInterval.Day, CDate(InternalInfo.DateStarted), Now) < 0 Then
 
                     InternalInfo.STatus = Registration.Expired
                     Exit Sub
@@ -113,7 +113,7 @@ Public Class SystemStatus
                     InternalInfo.STatus = Registration.Expired
                     Exit Sub
 
-                ElseIf DateDiff(DateInterval.Day, InternalInfo.DateStarted, Now) <= 30 Then
+                ElseIf DateDiff(DateInterval.Day, CDate(InternalInfo.DateStarted), Now) <= 30 Then
                     InternalInfo.STatus = Registration.FreeTrial
                 Else
 

@@ -47,8 +47,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\db.mdb;Persist Secur"& _ 
-            "ity Info=True;Jet OLEDB:Database Password=<db-password>")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=|DataDirectory|db.mdb")>  _
         Public ReadOnly Property dbConnectionString() As String
             Get
                 Return CType(Me("dbConnectionString"),String)
@@ -58,8 +57,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\EzWagez.mdb;Jet OLEDB"& _ 
-            ":Database Password=<db-password>")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=|DataDirectory|EzWagez.mdb")>  _
         Public ReadOnly Property EzWagezConnectionString() As String
             Get
                 Return CType(Me("EzWagezConnectionString"),String)
