@@ -29,12 +29,21 @@ Namespace EzWagezDataSetTableAdapters
             End Set
         End Property
 
+        ''' <summary>
+        ''' Reads the table's rows into a copy first and then loads them one by one, so that a form
+        ''' bound to the table sees rows added, as Mono's binding handles them, and no reset.
+        ''' </summary>
         Public Function Fill(ByVal dataTable As DataTable) As Integer
             If ClearBeforeFill Then dataTable.Clear()
+            Dim Rows As DataTable = dataTable.Clone()
             Using Connection As New SqliteConnection(ConnectionString), _
                   Adapter As New SqliteDataAdapter("SELECT * FROM [" & TableName & "]", Connection)
-                Return Adapter.Fill(dataTable)
+                Adapter.Fill(Rows)
             End Using
+            For Each Row As DataRow In Rows.Rows
+                dataTable.LoadDataRow(Row.ItemArray, LoadOption.OverwriteChanges)
+            Next
+            Return Rows.Rows.Count
         End Function
 
         Public Function Update(ByVal dataTable As DataTable) As Integer

@@ -9,4 +9,4 @@ mono stubs/VendorSite/bin/Debug/net48/VendorSite.exe "$PORT" &
 SITE=$!
 trap 'kill $SITE 2>/dev/null' EXIT
 cd src/bin/Debug/net48
-http_proxy=http://127.0.0.1:$PORT/ MONO_IOMAP=all mono EzWagez.exe
+http_proxy=http://127.0.0.1:$PORT/ LANG=en_US.UTF-8 MONO_IOMAP=all mono EzWagez.exe

@@ -5,4 +5,4 @@ cd "$(dirname "$0")/.."
 bash tools/printer.sh
 dotnet build tests/EzWagez.Tests -nologo -v q
 RUNNER=${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe
-MONO_IOMAP=all xvfb-run -a mono "$RUNNER" tests/EzWagez.Tests/bin/Debug/net48/EzWagez.Tests.dll -parallel none
+LANG=en_US.UTF-8 MONO_IOMAP=all xvfb-run -a mono --debug "$RUNNER" tests/EzWagez.Tests/bin/Debug/net48/EzWagez.Tests.dll -parallel none

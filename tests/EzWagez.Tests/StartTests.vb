@@ -26,6 +26,7 @@ Public Class StartTests
             Dim Info As New ProcessStartInfo("mono", "EzWagez.exe") With {.UseShellExecute = False, .WorkingDirectory = Folder}
             Info.EnvironmentVariables("DISPLAY") = DisplayName
             Info.EnvironmentVariables("MONO_IOMAP") = "all"
+            Info.EnvironmentVariables("LANG") = "en_US.UTF-8"
             Program = Process.Start(Info)
             Dim Windows As String = ""
             For Tries As Integer = 1 To 120

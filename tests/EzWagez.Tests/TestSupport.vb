@@ -26,6 +26,12 @@ Public Module TestSupport
         Directory.CreateDirectory(Folder)
         File.Copy(Path.Combine(ProgramFolder, "EzWagez.mdb"), Path.Combine(Folder, "EzWagez.mdb"))
         AppDomain.CurrentDomain.SetData("DataDirectory", Folder & "/")
+        FreshStartKeepingData()
+        Return Folder
+    End Function
+
+    ''' <summary>As a restart of the program: new forms and state on the same database.</summary>
+    Public Sub FreshStartKeepingData()
         For Each OpenForm As Form In Application.OpenForms.Cast(Of Form).ToList()
             OpenForm.Dispose()
         Next
@@ -37,8 +43,47 @@ Public Module TestSupport
         End With
         MyStat = New SystemStatus
         MyStat.GetSystemInfo()
-        Return Folder
-    End Function
+    End Sub
+
+    ''' <summary>Runs SQL on the test's database with the values as parameters @p0, @p1, ...</summary>
+    Public Sub Execute(ByVal Sql As String, ByVal ParamArray Values() As Object)
+        Using Connection As New Mono.Data.Sqlite.SqliteConnection(EzWagez.My.Settings.EzWagezConnectionString), _
+              Command As New Mono.Data.Sqlite.SqliteCommand(Sql, Connection)
+            For I As Integer = 0 To Values.Length - 1
+                Command.Parameters.AddWithValue("@p" & I, Values(I))
+            Next
+            Connection.Open()
+            Command.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    ''' <summary>An employee as the Employees table stores one.</summary>
+    Public Sub AddEmployee(ByVal SSN As String, ByVal First As String, ByVal Last As String, ByVal Status As String, _
+                           Optional ByVal PayType As String = "Hourly", Optional ByVal PayPeriod As String = "Weekly", _
+                           Optional ByVal FilingStatus As String = "Single", Optional ByVal Allowances As Integer = 0, _
+                           Optional ByVal Rate As Decimal = 10D, Optional ByVal AEIC As Boolean = False, Optional ByVal BothSpouses As Boolean = False)
+        Execute("INSERT INTO Employees (SSN, FirstName, MI, LastName, FormattedName, Status, Allowances, FilingStatus, PayPeriod, PayType, Rate, OvertimeRate, AEIC, BothSpousesFilingCert, HireDate, TerminationDate, DOB) " & _
+                "VALUES (@p0, @p1, '', @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p10, @p11, @p12, @p13, @p13, @p14)", _
+                SSN, First, Last, First & "  " & Last, Status, Allowances, FilingStatus, PayPeriod, PayType, Rate, Rate * 1.5D, AEIC, BothSpouses, "1/2/2008", #1/1/1980#)
+    End Sub
+
+    ''' <summary>A check as the Wages table stores one.</summary>
+    Public Sub AddCheck(ByVal SSN As String, ByVal CheckNo As Integer, ByVal CheckDate As Date, ByVal Gross As Decimal, _
+                        Optional ByVal Fed As Decimal = 0D, Optional ByVal SS As Decimal = 0D, Optional ByVal Medicare As Decimal = 0D, _
+                        Optional ByVal AEIC As Decimal = 0D, Optional ByVal Tips As Decimal = 0D)
+        Execute("INSERT INTO Wages (CheckNo, PayPeriodEnding, CurYear, EmployeeID, Tips, Gross, Fed, SS, Medicare, AEIC, CheckDate, Hours, OverTimeHours, Net, Notes) " & _
+                "VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p1, 0, 0, @p10, '')", _
+                CheckNo, CheckDate, CheckDate.Year, SSN, Tips, Gross, Fed, SS, Medicare, AEIC, Gross - Fed - SS - Medicare + AEIC)
+    End Sub
+
+    ''' <summary>Types into a bound control as a user does: the text, then the value it shows goes to its row.</summary>
+    Public Sub Type(ByVal Box As Control, ByVal Text As String)
+        If TypeOf Box Is TextBoxBase Then CType(Box, TextBoxBase).Modified = True
+        Box.Text = Text
+        For Each Item As Binding In Box.DataBindings
+            Item.WriteValue()
+        Next
+    End Sub
 
     ''' <summary>Rows of a table of the test's database, read with SQL.</summary>
     Public Function Query(ByVal Sql As String) As DataTable
@@ -51,31 +96,40 @@ Public Module TestSupport
     End Function
 
     ''' <summary>
-    ''' Runs an action that opens a modal window (a message box, an input box, a dialog) and
-    ''' answers each window as it comes with the next of the given answers: the text of a button
-    ''' to press, or "=text" to type into the window's text box and press OK. Returns the texts
-    ''' that the answered windows showed, one string a window.
+    ''' Runs an action that opens modal windows (message boxes, input boxes, dialogs) and answers
+    ''' each with the next of the given answers: the text of a button to press, or "=text" to type
+    ''' into the window's text box and press OK. A window beyond the answers fails the test.
+    ''' Returns what each answered window showed.
     ''' </summary>
     Public Function Answering(ByVal Action As Action, ByVal ParamArray Answers() As String) As List(Of String)
         Dim Seen As New List(Of String)
+        Dim Unexpected As New List(Of String)
         Dim Pending As New Queue(Of String)(Answers)
         Dim Before As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form))
         Dim Clock As New System.Windows.Forms.Timer With {.Interval = 150}
         AddHandler Clock.Tick, _
             Sub()
-                If Pending.Count = 0 Then Exit Sub
                 For Each Window As Form In Application.OpenForms.Cast(Of Form).ToList()
                     If Before.Contains(Window) OrElse Not Window.Visible OrElse Not Window.Modal Then Continue For
-                    Seen.Add(Window.Text & ": " & String.Join(" ", AllControls(Window).Where(Function(c) TypeOf c Is Label).Select(Function(c) c.Text)))
+                    Before.Add(Window)
+                    Dim Shown As String = Window.Text & ": " & WindowText(Window)
+                    Dim Buttons = AllControls(Window).OfType(Of Button).ToList()
+                    If Pending.Count = 0 Then
+                        Unexpected.Add(Shown)
+                        Buttons.Last().PerformClick()
+                        Exit For
+                    End If
+                    Seen.Add(Shown)
                     Dim Answer As String = Pending.Dequeue()
                     If Answer.StartsWith("=") Then
-                        Dim Box = AllControls(Window).OfType(Of TextBox).First()
-                        Box.Text = Answer.Substring(1)
+                        AllControls(Window).OfType(Of TextBox).First().Text = Answer.Substring(1)
                         Answer = "OK"
                     End If
-                    Dim Pressed = AllControls(Window).OfType(Of Button).FirstOrDefault(Function(b) b.Text.Replace("&", "") = Answer)
-                    If Pressed Is Nothing Then Throw New XunitException("No button " & Answer & " in " & Seen.Last)
-                    Before.Add(Window)
+                    Dim Pressed = Buttons.FirstOrDefault(Function(b) b.Text.Replace("&", "") = Answer)
+                    If Pressed Is Nothing Then
+                        Unexpected.Add("no button " & Answer & " in " & Shown)
+                        Pressed = Buttons.Last()
+                    End If
                     Pressed.PerformClick()
                     Exit For
                 Next
@@ -83,17 +137,27 @@ Public Module TestSupport
         Clock.Start()
         Try
             Action()
-            Dim Waited As Integer = 0
-            While Pending.Count > 0 AndAlso Waited < 100
+            For Waited As Integer = 1 To 60
+                If Pending.Count = 0 Then Exit For
                 Application.DoEvents()
                 Thread.Sleep(50)
-                Waited += 1
-            End While
+            Next
+            Settle()
         Finally
             Clock.Stop()
         End Try
+        Assert.True(Unexpected.Count = 0, "Unexpected: " & String.Join(" | ", Unexpected))
         Assert.True(Pending.Count = 0, "Windows not seen; answered: " & String.Join(" | ", Seen))
         Return Seen
+    End Function
+
+    ''' <summary>The labels of a window, or the message a message box draws.</summary>
+    Private Function WindowText(ByVal Window As Form) As String
+        Dim Parts As New List(Of String)(AllControls(Window).OfType(Of Label).Select(Function(c) c.Text))
+        For Each Field In Window.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+            If Field.FieldType Is GetType(String) Then Parts.Add(CStr(Field.GetValue(Window)))
+        Next
+        Return String.Join(" ", Parts)
     End Function
 
     Public Iterator Function AllControls(ByVal Parent As Control) As IEnumerable(Of Control)
