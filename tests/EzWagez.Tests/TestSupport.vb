@@ -125,10 +125,17 @@ Public Module TestSupport
                         AllControls(Window).OfType(Of TextBox).First().Text = Answer.Substring(1)
                         Answer = "OK"
                     End If
-                    Dim Pressed = Buttons.FirstOrDefault(Function(b) b.Text.Replace("&", "") = Answer)
+                    Dim Pressed = Buttons.FirstOrDefault(Function(b) b.Visible AndAlso b.Text.Replace("&", "") = Answer)
                     If Pressed Is Nothing Then
-                        Unexpected.Add("no button " & Answer & " in " & Shown)
-                        Pressed = Buttons.Last()
+                        ' The window is still at work: look again at the next tick.
+                        Before.Remove(Window)
+                        Seen.RemoveAt(Seen.Count - 1)
+                        Dim Rest As New List(Of String)(Pending)
+                        Pending.Clear()
+                        For Each Item In {Answers(Answers.Length - Rest.Count - 1)}.Concat(Rest)
+                            Pending.Enqueue(Item)
+                        Next
+                        Exit For
                     End If
                     Pressed.PerformClick()
                     Exit For
@@ -137,7 +144,7 @@ Public Module TestSupport
         Clock.Start()
         Try
             Action()
-            For Waited As Integer = 1 To 60
+            For Waited As Integer = 1 To 200
                 If Pending.Count = 0 Then Exit For
                 Application.DoEvents()
                 Thread.Sleep(50)
