@@ -23,6 +23,8 @@ Public Class Form941
                 btnRecord.Text = "Delete"
             Else
                 Forms941BindingSource.AddNew()
+                ' Mono leaves the position where it was; the new row is the last one.
+                Forms941BindingSource.Position = Forms941BindingSource.Count - 1
             End If
             Calculate941()
 

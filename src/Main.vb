@@ -198,6 +198,7 @@ Public Class Main
             ' For "Ann", "B", "Lee" this gives "Ann B Lee". With no MI it gives "Ann  Lee", with
             ' two spaces.
             Me.EmployeesBindingSource.Current("FormattedName") = strFirstName & IIf(strMI = "", " ", " " & strMI) & " " & strLastName
+            PullBoundValues(Me)
             Me.Validate()
             Me.EmployeesBindingSource.EndEdit()
             Me.EmployeesTableAdapter.Update(Me.EzWagezDataSet.Employees)
@@ -352,7 +353,16 @@ Public Class Main
     Private Sub NewToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripButton.Click
         Try
 
-            EmployeesBindingSource.AddNew()
+            Dim NewEmployee As DataRowView = EmployeesBindingSource.AddNew()
+            ' Mono binds no empty date or flag into a date picker or check box and leaves the
+            ' position where it was, so the new row gets them before it becomes the current one,
+            ' the last.
+            NewEmployee("AEIC") = False
+            NewEmployee("BothSpousesFilingCert") = False
+            NewEmployee("HireDate") = Format(Today, "d")
+            NewEmployee("TerminationDate") = Format(Today, "d")
+            NewEmployee("DOB") = DateAdd(DateInterval.Year, -15, Now())
+            EmployeesBindingSource.Position = EmployeesBindingSource.Count - 1
             ' A new record's birth date starts 15 years before today.
             Me.DOBDateTimePicker.Value = DateAdd(DateInterval.Year, -15, Now())
             ' Index 0 selects "Daily", "Single", "Hourly" and "Active".

@@ -81,6 +81,36 @@ Module Module1
         ' is never set, so one page prints.
         e.Graphics.DrawImage(pimage, ULCorner)
     End Sub
+    ''' <summary>
+    ''' Writes the values that the visible bound controls of a form show into their current rows,
+    ''' as .NET does when an edit ends and Mono does not. Currency text such as "$1,234.50" is
+    ''' read as a number, and an empty text as no value.
+    ''' </summary>
+    Public Sub PullBoundValues(ByVal Parent As Control)
+        For Each Child As Control In Parent.Controls
+            If Not Child.Visible Then Continue For
+            For Each Link As Binding In Child.DataBindings
+                If Link.DataSourceUpdateMode = DataSourceUpdateMode.Never OrElse Link.BindingManagerBase Is Nothing _
+                    OrElse Link.BindingManagerBase.Count = 0 OrElse Link.PropertyName = "SelectedItem" Then Continue For
+                Dim Row As DataRowView = Link.BindingManagerBase.Current
+                Dim Column As DataColumn = Row.Row.Table.Columns(Link.BindingMemberInfo.BindingField)
+                ' A date picker gives a text column the date as it shows it, and a date column its value.
+                If TypeOf Child Is DateTimePicker AndAlso (Link.PropertyName = "Text") <> (Column.DataType Is GetType(String)) Then Continue For
+                Dim Value As Object = CallByName(Child, Link.PropertyName, CallType.Get)
+                If TypeOf Value Is String AndAlso Column.DataType IsNot GetType(String) Then
+                    If Trim(Value) = "" Then
+                        Value = DBNull.Value
+                    ElseIf Column.DataType Is GetType(Date) Then
+                        Value = CDate(Value)
+                    ElseIf Column.DataType IsNot GetType(Boolean) Then
+                        Value = Convert.ChangeType(Decimal.Parse(Value, Globalization.NumberStyles.Any), Column.DataType)
+                    End If
+                End If
+                Row(Column.ColumnName) = Value
+            Next
+            PullBoundValues(Child)
+        Next
+    End Sub
     'CallProcess Subroutine: runs the program at the given path and waits for it to exit
     Public Sub CallProcess(ByVal path As String)
         Dim proc As New System.Diagnostics.Process

@@ -965,7 +965,6 @@ Partial Public Class PayChecks
         '
         Me.WagesBindingSource.DataMember = "Wages"
         Me.WagesBindingSource.DataSource = Me.EzWagezDataSet
-        Me.WagesBindingSource.Sort = "CheckDate desc"
         '
         'grpModify
         '
@@ -1231,7 +1230,6 @@ Partial Public Class PayChecks
         '
         'CheckDatePicker
         '
-        Me.CheckDatePicker.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.WagesBindingSource, "CheckDate", True))
         Me.CheckDatePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.WagesBindingSource, "CheckDate", True))
         Me.CheckDatePicker.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CheckDatePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
@@ -1243,7 +1241,6 @@ Partial Public Class PayChecks
         'PayPeriodPicker
         '
         Me.PayPeriodPicker.CalendarTitleForeColor = System.Drawing.Color.FloralWhite
-        Me.PayPeriodPicker.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.WagesBindingSource, "PayPeriodEnding", True))
         Me.PayPeriodPicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.WagesBindingSource, "PayPeriodEnding", True))
         Me.PayPeriodPicker.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PayPeriodPicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
@@ -2195,6 +2192,8 @@ Partial Public Class PayChecks
         CType(Me.EzWagezDataSet, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.WagesDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.WagesBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        ' Mono refuses a sort while the binding source is being initialized.
+        Me.WagesBindingSource.Sort = "CheckDate desc"
         Me.grpModify.ResumeLayout(False)
         Me.grpModify.PerformLayout()
         Me.GroupTaxes.ResumeLayout(False)

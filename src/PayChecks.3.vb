@@ -183,6 +183,7 @@ Partial Public Class PayChecks
                 .Current("EmployeeID") = EmployeesBindingSource.Current("SSN")
                 .Current("CurYear") = Year(PayPeriodPicker.Value)
             End With
+            PullBoundValues(Me)
             Me.Validate()
             WagesBindingSource.EndEdit()
             WagesTableAdapter.Update(Me.EzWagezDataSet)

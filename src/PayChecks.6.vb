@@ -240,7 +240,12 @@ Partial Public Class PayChecks
 
     Private Sub NewToolStripButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles NewToolStripButton.Click
         Try
-            WagesBindingSource.AddNew()
+            Dim NewCheck As DataRowView = WagesBindingSource.AddNew()
+            ' Mono binds no empty date into a date picker and leaves the position where it was,
+            ' so the new row gets its dates before it becomes the current one, the last.
+            NewCheck("CheckDate") = Today
+            NewCheck("PayPeriodEnding") = Today
+            WagesBindingSource.Position = WagesBindingSource.Count - 1
             Status = "Creating a New"
             EnableCheck()
 

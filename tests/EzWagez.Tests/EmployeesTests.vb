@@ -47,12 +47,12 @@ Public Class EmployeesTests
         FreshStart()
         AddEmployee("111-11-1111", "Ann", "Lee", "Active")
         Dim Screen As Main = OpenMain()
-        Screen.NewToolStripButton.PerformClick()
+        Answering(Sub() Screen.NewToolStripButton.PerformClick())
         Settle()
 
         Dim Refused = Sub(Field As Control)
                           Screen.ToolTip1.Tag = ""
-                          Screen.SaveToolStripButton.PerformClick()
+                          Answering(Sub() Screen.SaveToolStripButton.PerformClick())
                           Assert.Equal(Field.Name, Screen.ToolTip1.Tag)
                           Assert.Equal(1, Query("SELECT * FROM Employees").Rows.Count)
                       End Sub
@@ -65,8 +65,7 @@ Public Class EmployeesTests
         Type(Screen.OvertimeRateTextBox, "18.75")
         Type(Screen.MITextBox, "Q")
 
-        Screen.SaveToolStripButton.PerformClick()
-        Settle()
+        Answering(Sub() Screen.SaveToolStripButton.PerformClick())
         Dim Stored As DataTable = Query("SELECT FormattedName, Rate, OvertimeRate, Status, PayType FROM Employees WHERE SSN = '123-45-6789'")
         Assert.Equal(1, Stored.Rows.Count)
         Assert.Equal("Jo Q Smith", Stored.Rows(0)("FormattedName"))
@@ -79,6 +78,8 @@ Public Class EmployeesTests
         FreshStartKeepingData()
         Dim Again As Main = OpenMain()
         Assert.Equal("Jo Q Smith", Again.EzWagezDataSet.Employees.FindBySSN("123-45-6789").FormattedName)
+        Assert.Equal("Ann  Lee", Again.EzWagezDataSet.Employees.FindBySSN("111-11-1111").FormattedName)
+        Assert.Equal("2 Current Employees", Header(Again))
     End Sub
 
     <Fact>
@@ -86,10 +87,9 @@ Public Class EmployeesTests
         FreshStart()
         AddEmployee("111-11-1111", "Ann", "Lee", "Active", Rate:=10D)
         Dim Screen As Main = OpenMain()
-        Screen.OpenToolStripButton.PerformClick()
+        Answering(Sub() Screen.OpenToolStripButton.PerformClick())
         Type(Screen.RateTextBox, "11")
-        Screen.SaveToolStripButton.PerformClick()
-        Settle()
+        Answering(Sub() Screen.SaveToolStripButton.PerformClick())
         Assert.Equal(11D, CDec(Query("SELECT Rate FROM Employees").Rows(0)(0)))
 
     End Sub
