@@ -48,4 +48,118 @@ Public Class PayChecksTests
         Assert.Equal(484.36D, Math.Round(CDec(Stored("Net")), 2))
         Assert.Equal(1, EzWagez.My.MyProject.Forms.Main.WagesBindingSource.Count)
     End Sub
+
+    Private Shared ReadOnly ThisYear As Integer = Year(Now)
+
+    Private Shared Function Tip(ByVal Checks As PayChecks) As ToolTip
+        Return GetType(PayChecks).GetProperty("ToolTip1", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(Checks)
+    End Function
+
+    <Fact>
+    Public Sub AMarriedMonthlySalariedCheckIsWithheldFromItsTable()
+        FreshStart()
+        AddEmployee("222-22-2222", "Bob", "Ray", "Active", "Salaried", "Monthly", "Married", 2, 48000D)
+        Dim Checks As PayChecks = OpenPayChecks("222-22-2222")
+        NewCheck(Checks, "201")
+        ' 48,000 / 12 = 4,000; less two monthly allowances of 291.67 = 3,416.66;
+        ' 129.60 + 15% of (3,416.66 - 1,963) = 347.65.
+        Assert.Equal("$4,000.00", Checks.GrossTextBox.Text)
+        Assert.Equal("$347.65", Checks.lblFed2.Text)
+        Assert.Equal("$248.00", Checks.lblSS2.Text)
+        Assert.Equal("$58.00", Checks.lblMedicare2.Text)
+        Assert.Equal("$3,346.35", Checks.lblNet2.Text)
+    End Sub
+
+    <Fact>
+    Public Sub SocialSecurityStopsAtTheCapWithinACheck()
+        FreshStart()
+        AddEmployee("111-11-1111", "Ann", "Lee", "Active", "Hourly", "Weekly", "Single", 0, 12.5D)
+        AddCheck("111-11-1111", 1, New Date(ThisYear, 1, 4), 60000D)
+        AddCheck("111-11-1111", 2, New Date(ThisYear, 1, 11), 41800D)
+        Dim Checks As PayChecks = OpenPayChecks("111-11-1111")
+        NewCheck(Checks, "3", "40")
+        ' Earlier pay 101,800 leaves 200 of this 500 under the 102,000 cap: 6.2% of 200.
+        Assert.Equal("$12.40", Checks.lblSS2.Text)
+        Assert.Equal("$7.25", Checks.lblMedicare2.Text)
+        Answering(Sub() Checks.btnCancel.PerformClick())
+        ' A zero gross has nothing to calculate.
+        Answering(Sub() Checks.NewToolStripButton.PerformClick())
+        Type(Checks.HoursTextBox, "0")
+        Dim Shown = Answering(Sub() Checks.btnCalculateCheck.PerformClick(), "OK")
+        Assert.Contains("Nothing to Calculate", Shown(0))
+        Assert.False(Checks.btnRecord.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub AdvanceEICFollowsItsThreeTiers()
+        FreshStart()
+        AddEmployee("111-11-1111", "Ann", "Lee", "Active", "Hourly", "Weekly", "Single", 0, 10D, AEIC:=True)
+        Dim Checks As PayChecks = OpenPayChecks("111-11-1111")
+        ' Weekly single: 20.4% up to 165, then 33.65, then less 9.588% of the pay over 303.
+        For Each Tier In {({"10", "$20.40"}), ({"20", "$33.65"}), ({"40", "$24.35"})}
+            NewCheck(Checks, "5", Tier(0))
+            Assert.Equal(Tier(1), Checks.AEICTextBox.Text)
+            Answering(Sub() Checks.btnCancel.PerformClick())
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub RecordNeedsANumberThatNoOtherCheckHas()
+        FreshStart()
+        AddEmployee("111-11-1111", "Ann", "Lee", "Active", "Hourly", "Weekly", "Single", 0, 12.5D)
+        AddCheck("111-11-1111", 7, New Date(ThisYear, 2, 1), 300D)
+        Dim Checks As PayChecks = OpenPayChecks("111-11-1111")
+        NewCheck(Checks, "", "40")
+        Answering(Sub() Checks.btnRecord.PerformClick())
+        Assert.Equal("Check No is Required", Tip(Checks).ToolTipTitle)
+        Type(Checks.TextBoxCheckNo, "7")
+        Answering(Sub() Checks.btnRecord.PerformClick())
+        Assert.Equal("Duplicate Check Number", Tip(Checks).ToolTipTitle)
+        Assert.Equal(1, Query("SELECT * FROM Wages").Rows.Count)
+        Type(Checks.TextBoxCheckNo, "8")
+        Answering(Sub() Checks.btnRecord.PerformClick())
+        Assert.Equal(2, Query("SELECT * FROM Wages").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub ACheckIsDeletedAfterItsConfirmation()
+        FreshStart()
+        AddEmployee("111-11-1111", "Ann", "Lee", "Active")
+        AddCheck("111-11-1111", 7, New Date(ThisYear, 2, 1), 300D)
+        AddCheck("111-11-1111", 8, New Date(ThisYear, 2, 8), 300D)
+        Dim Checks As PayChecks = OpenPayChecks("111-11-1111")
+        Answering(Sub() Checks.BindingNavigatorDeleteItem.PerformClick(), "No")
+        Assert.Equal(2, Query("SELECT * FROM Wages").Rows.Count)
+        Dim Shown = Answering(Sub() Checks.BindingNavigatorDeleteItem.PerformClick(), "Yes")
+        Assert.Contains("check for Ann  Lee?", Shown(0))
+        Assert.Equal(1, Query("SELECT * FROM Wages").Rows.Count)
+        Assert.Equal(1, EzWagez.My.MyProject.Forms.Main.WagesBindingSource.Count)
+    End Sub
+
+    <Fact>
+    Public Sub TotalsForTheYearAndAQuarter()
+        FreshStart()
+        AddEmployee("111-11-1111", "Ann", "Lee", "Active")
+        AddEmployee("222-22-2222", "Bob", "Ray", "Active")
+        AddCheck("111-11-1111", 1, New Date(ThisYear, 2, 1), 1000D, 100D, 62D, 14.5D)
+        AddCheck("111-11-1111", 2, New Date(ThisYear, 5, 1), 500D, 50D, 31D, 7.25D)
+        AddCheck("222-22-2222", 3, New Date(ThisYear, 2, 1), 2000D, 200D, 124D, 29D)
+        AddCheck("222-22-2222", 4, New Date(ThisYear - 1, 2, 1), 700D, 70D, 43.4D, 10.15D)
+        Dim Checks As PayChecks = OpenPayChecks("111-11-1111")
+        Assert.Equal("$1,500.00", Checks.lblYTDGross.Text)
+        Assert.Equal("$1,235.25", Checks.lblYTDNet.Text)
+        Assert.Equal("$3,500.00", Checks.lblCoGross.Text)
+        Assert.Equal("$434.00", Checks.lblCoSS.Text)
+        Assert.Equal("$101.50", Checks.lblCoMedicare.Text)
+
+        Answering(Sub() Checks.ToolStripButtonDuration.PerformClick(), "1st Quarter>OK")
+        Assert.Equal("1st Quarter", Checks.ToolStripButtonDuration.Text)
+        Assert.Equal("$1,000.00", Checks.lblYTDGross.Text)
+        Assert.Equal("$3,000.00", Checks.lblCoGross.Text)
+        Assert.True(Checks.ToolStripButton941.Visible)
+
+        Dim Shown = Answering(Sub() Checks.ToolStripButtonYear.PerformClick(), (ThisYear - 1) & ">OK")
+        Assert.Equal(CStr(ThisYear - 1), Checks.ToolStripButtonYear.Text)
+        Assert.Equal("$700.00", Checks.lblCoGross.Text)
+    End Sub
 End Class

@@ -76,13 +76,10 @@ Public Module TestSupport
                 CheckNo, CheckDate, CheckDate.Year, SSN, Tips, Gross, Fed, SS, Medicare, AEIC, Gross - Fed - SS - Medicare + AEIC)
     End Sub
 
-    ''' <summary>Types into a bound control as a user does: the text, then the value it shows goes to its row.</summary>
+    ''' <summary>Types into a control as a user does.</summary>
     Public Sub Type(ByVal Box As Control, ByVal Text As String)
         If TypeOf Box Is TextBoxBase Then CType(Box, TextBoxBase).Modified = True
         Box.Text = Text
-        For Each Item As Binding In Box.DataBindings
-            Item.WriteValue()
-        Next
     End Sub
 
     ''' <summary>Rows of a table of the test's database, read with SQL.</summary>
@@ -98,7 +95,8 @@ Public Module TestSupport
     ''' <summary>
     ''' Runs an action that opens modal windows (message boxes, input boxes, dialogs) and answers
     ''' each with the next of the given answers: the text of a button to press, or "=text" to type
-    ''' into the window's text box and press OK. A window beyond the answers fails the test.
+    ''' into the window's text box and press OK, each led by "choice>" to pick a radio button or
+    ''' list item first. A window beyond the answers fails the test.
     ''' Returns what each answered window showed.
     ''' </summary>
     Public Function Answering(ByVal Action As Action, ByVal ParamArray Answers() As String) As List(Of String)
@@ -121,6 +119,14 @@ Public Module TestSupport
                     End If
                     Seen.Add(Shown)
                     Dim Answer As String = Pending.Dequeue()
+                    Dim Choices() As String = Answer.Split(">"c)
+                    For Each Choice In Choices.Take(Choices.Length - 1)
+                        For Each Item As Control In AllControls(Window)
+                            If TypeOf Item Is RadioButton AndAlso Item.Text = Choice Then CType(Item, RadioButton).Checked = True
+                            If TypeOf Item Is ListBox Then CType(Item, ListBox).SelectedItem = CType(Item, ListBox).Items.Cast(Of Object).FirstOrDefault(Function(o) CStr(o) = Choice)
+                        Next
+                    Next
+                    Answer = Choices.Last()
                     If Answer.StartsWith("=") Then
                         AllControls(Window).OfType(Of TextBox).First().Text = Answer.Substring(1)
                         Answer = "OK"
