@@ -48,9 +48,9 @@ Public Class Form941
             lblTaxableTips.Text = Format(curQtrTotals.Tips, "###,##0.00")
             lblSSPerc2.Text = "X " & curQtrTotals.SSPerc & " = "
             lblTipsTax.Text = Format(curQtrTotals.Tips * curQtrTotals.SSPerc, "###,##0.00")
-            lblTaxableMedicare.Text = Format(curQtrTotals.Medicare, "###,##0.00")
+            lblTaxableMedicare.Text = Format(curQtrTotals.Gross + curQtrTotals.Tips, "###,##0.00")
             lblMedPerc.Text = "X " & curQtrTotals.MedPerc & " = "
-            lblMedicareTax.Text = Format(curQtrTotals.Medicare * curQtrTotals.MedPerc, "###,##0.00")
+            lblMedicareTax.Text = Format((curQtrTotals.Gross + curQtrTotals.Tips) * curQtrTotals.MedPerc, "###,##0.00")
             ' Each total re-reads the formatted text of the labels filled just above, so it adds
             ' the shown two-decimal amounts, and these lines must run in this order.
             lblTotSSMedTax.Text = Format(CDbl(lblSSTax.Text) + CDbl(lblTipsTax.Text) + CDbl(lblMedicareTax.Text), "###,##0.00")
@@ -120,6 +120,7 @@ Public Class Form941
                 Me.Validate()
                 ' Quarter is set before EndEdit so the new row is committed with its key.
                 Forms941BindingSource.Current("Quarter") = QtrNo.ToString
+                PullBoundValues(Me)
                 Forms941BindingSource.EndEdit()
                 Forms941TableAdapter.Update(Me.EzWagezDataSet.Forms941)
                 btnRecord.Visible = False

@@ -7,16 +7,17 @@ Partial Public Class PayChecks
             ' 01/01/2024 and an end of 01/01/2025 display as ending 12/31/2024.
             If MsgBox("Do you want to purge all wage data, including Forms 941" + vbCrLf + "for the period starting on " + CStr(QtrToShow.StartDate) + " and ending on " + CStr(DateAdd(DateInterval.Day, -1, QtrToShow.EndDate)) + "?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Please Confirm this Irreversible Operation") = MsgBoxResult.No Then Exit Sub
             ' Only rows exposed through WagesBindingSource, after its filter, are deleted.
-            ' RemoveCurrent shrinks Count, so the loop ends once none remain.
+            ' Each removal shrinks Count, so the loop ends once none remain. The first row goes
+            ' each time: Mono leaves the current position past the end after a removal.
             While WagesBindingSource.Count > 0
-                WagesBindingSource.RemoveCurrent()
+                WagesBindingSource.RemoveAt(0)
             End While
             ' Reload Forms941 so the matching below runs against the stored rows.
             Forms941TableAdapter.Fill(EzWagezDataSet.Forms941)
             Dim dt941 As BindingSource
             Dim i As Integer
-            ' QtrNo 0 means the whole year, so every Form 941 row of that year is removed.
-            If QtrToShow.QtrNo = 0 Then
+            ' In Year view every Form 941 row of that year is removed.
+            If ToolStripButtonDuration.Text = "Year" Then
                 dt941 = Forms941BindingSource
                 dt941.MoveFirst()
                 ' The upper bound is fixed when the loop starts, so each pass handles exactly one

@@ -131,6 +131,7 @@ Partial Public Class PayChecks
             ListViewSummary.Items.Clear()
 
             curQtrTotals.Gross = 0
+            curQtrTotals.Fed = 0
             curQtrTotals.Medicare = 0
             curQtrTotals.SS = 0
             curQtrTotals.Tips = 0

@@ -41,7 +41,7 @@ Namespace EzWagezDataSetTableAdapters
                 Adapter.Fill(Rows)
             End Using
             For Each Row As DataRow In Rows.Rows
-                dataTable.LoadDataRow(Row.ItemArray, LoadOption.OverwriteChanges)
+                dataTable.Rows.Add(Row.ItemArray).AcceptChanges()
             Next
             Return Rows.Rows.Count
         End Function
