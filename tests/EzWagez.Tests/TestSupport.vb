@@ -96,7 +96,7 @@ Public Module TestSupport
     ''' Runs an action that opens modal windows (message boxes, input boxes, dialogs) and answers
     ''' each with the next of the given answers: the text of a button to press, or "=text" to type
     ''' into the window's text box and press OK, each led by "choice>" to pick a radio button or
-    ''' list item first. A window beyond the answers fails the test.
+    ''' list item first, or "Close()" to close the window. A window beyond the answers fails the test.
     ''' Returns what each answered window showed.
     ''' </summary>
     Public Function Answering(ByVal Action As Action, ByVal ParamArray Answers() As String) As List(Of String)
@@ -127,6 +127,10 @@ Public Module TestSupport
                         Next
                     Next
                     Answer = Choices.Last()
+                    If Answer = "Close()" Then
+                        Window.Close()
+                        Exit For
+                    End If
                     If Answer.StartsWith("=") Then
                         AllControls(Window).OfType(Of TextBox).First().Text = Answer.Substring(1)
                         Answer = "OK"
