@@ -81,6 +81,9 @@ Public Class Import
                 ' rowCount. Values are copied by column position, so both tables must have the
                 ' same columns in the same order. A mismatch throws and is reported by the Catch.
                 AllowanceBindingSource.AddNew()
+                ' Mono leaves the position where it was, so the new row is made the current one,
+                ' which the EndEdit below commits.
+                AllowanceBindingSource.Position = rowCount
                 row = AllowanceBindingSource1(rowCount).row
                 itemArray = row.ItemArray
                 For index = 0 To itemArray.GetUpperBound(0)
@@ -99,6 +102,7 @@ Public Class Import
 
             For rowCount As Integer = 0 To SingleDailyBindingSource1.Count - 1
                 SingleDailyBindingSource.AddNew()
+                SingleDailyBindingSource.Position = rowCount
                 row = SingleDailyBindingSource1(rowCount).row
                 itemArray = row.ItemArray
                 ' Starts at 1, so column 0 is not copied and each new local row keeps the column-0
@@ -119,6 +123,7 @@ Public Class Import
 
             For rowCount As Integer = 0 To SingleWeeklyBindingSource1.Count - 1
                 SingleWeeklyBindingSource.AddNew()
+                SingleWeeklyBindingSource.Position = rowCount
                 row = SingleWeeklyBindingSource1(rowCount).row
                 itemArray = row.ItemArray
                 For index = 1 To itemArray.GetUpperBound(0)
@@ -136,6 +141,7 @@ Public Class Import
 
             For rowCount As Integer = 0 To SingleBiWeeklyBindingSource1.Count - 1
                 SingleBiWeeklyBindingSource.AddNew()
+                SingleBiWeeklyBindingSource.Position = rowCount
                 row = SingleBiWeeklyBindingSource1(rowCount).row
                 itemArray = row.ItemArray
                 For index = 1 To itemArray.GetUpperBound(0)
@@ -153,6 +159,7 @@ Public Class Import
 
             For rowCount As Integer = 0 To SingleSemiMonthlyBindingSource1.Count - 1
                 SingleSemiMonthlyBindingSource.AddNew()
+                SingleSemiMonthlyBindingSource.Position = rowCount
                 row = SingleSemiMonthlyBindingSource1(rowCount).row
                 itemArray = row.ItemArray
                 For index = 1 To itemArray.GetUpperBound(0)
@@ -170,6 +177,7 @@ Public Class Import
 
             For rowCount As Integer = 0 To SingleMonthlyBindingSource1.Count - 1
                 SingleMonthlyBindingSource.AddNew()
+                SingleMonthlyBindingSource.Position = rowCount
                 row = SingleMonthlyBindingSource1(rowCount).row
                 itemArray = row.ItemArray
                 For index = 1 To itemArray.GetUpperBound(0)
@@ -187,6 +195,7 @@ Public Class Import
 
             For rowCount As Integer = 0 To MarriedDailyBindingSource1.Count - 1
                 MarriedDailyBindingSource.AddNew()
+                MarriedDailyBindingSource.Position = rowCount
                 row = MarriedDailyBindingSource1(rowCount).row
                 itemArray = row.ItemArray
                 For index = 1 To itemArray.GetUpperBound(0)
@@ -204,6 +213,7 @@ Public Class Import
 
             For rowCount As Integer = 0 To MarriedWeeklyBindingSource1.Count - 1
                 MarriedWeeklyBindingSource.AddNew()
+                MarriedWeeklyBindingSource.Position = rowCount
                 row = MarriedWeeklyBindingSource1(rowCount).row
                 itemArray = row.ItemArray
                 For index = 1 To itemArray.GetUpperBound(0)
@@ -221,6 +231,7 @@ Public Class Import
 
             For rowCount As Integer = 0 To MarriedBiWeeklyBindingSource1.Count - 1
                 MarriedBiWeeklyBindingSource.AddNew()
+                MarriedBiWeeklyBindingSource.Position = rowCount
                 row = MarriedBiWeeklyBindingSource1(rowCount).row
                 itemArray = row.ItemArray
                 For index = 1 To itemArray.GetUpperBound(0)
@@ -238,6 +249,7 @@ Public Class Import
 
             For rowCount As Integer = 0 To MarriedSemiMonthlyBindingSource1.Count - 1
                 MarriedSemiMonthlyBindingSource.AddNew()
+                MarriedSemiMonthlyBindingSource.Position = rowCount
                 row = MarriedSemiMonthlyBindingSource1(rowCount).row
                 itemArray = row.ItemArray
                 For index = 1 To itemArray.GetUpperBound(0)
@@ -255,6 +267,7 @@ Public Class Import
 
             For rowCount As Integer = 0 To MarriedMonthlyBindingSource1.Count - 1
                 MarriedMonthlyBindingSource.AddNew()
+                MarriedMonthlyBindingSource.Position = rowCount
                 row = MarriedMonthlyBindingSource1(rowCount).row
                 itemArray = row.ItemArray
                 For index = 1 To itemArray.GetUpperBound(0)
@@ -272,6 +285,7 @@ Public Class Import
 
             For rowCount As Integer = 0 To AEICBindingSource1.Count - 1
                 AEICBindingSource.AddNew()
+                AEICBindingSource.Position = rowCount
                 row = AEICBindingSource1(rowCount).row
                 itemArray = row.ItemArray
                 For index = 1 To itemArray.GetUpperBound(0)
@@ -289,6 +303,7 @@ Public Class Import
 
             For rowCount As Integer = 0 To AEICPercBindingSource1.Count - 1
                 AEICPercBindingSource.AddNew()
+                AEICPercBindingSource.Position = rowCount
                 row = AEICPercBindingSource1(rowCount).row
                 itemArray = row.ItemArray
                 ' Like Allowance, this table copies column 0 as well.

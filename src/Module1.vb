@@ -82,33 +82,41 @@ Module Module1
         e.Graphics.DrawImage(pimage, ULCorner)
     End Sub
     ''' <summary>
-    ''' Writes the values that the visible bound controls of a form show into their current rows,
-    ''' as .NET does when an edit ends and Mono does not. Currency text such as "$1,234.50" is
-    ''' read as a number, and an empty text as no value.
+    ''' Writes the values that a form's bound controls show into their current rows, as .NET does
+    ''' when an edit ends and Mono does not. Labels go first and hidden labels not at all, so a
+    ''' box that edits a field wins over a label that shows it. Currency text such as "$1,234.50"
+    ''' is read as a number, and an empty text as no value.
     ''' </summary>
     Public Sub PullBoundValues(ByVal Parent As Control)
-        For Each Child As Control In Parent.Controls
-            If Not Child.Visible Then Continue For
-            For Each Link As Binding In Child.DataBindings
-                If Link.DataSourceUpdateMode = DataSourceUpdateMode.Never OrElse Link.BindingManagerBase Is Nothing _
-                    OrElse Link.BindingManagerBase.Count = 0 OrElse Link.PropertyName = "SelectedItem" Then Continue For
-                Dim Row As DataRowView = Link.BindingManagerBase.Current
-                Dim Column As DataColumn = Row.Row.Table.Columns(Link.BindingMemberInfo.BindingField)
-                ' A date picker gives a text column the date as it shows it, and a date column its value.
-                If TypeOf Child Is DateTimePicker AndAlso (Link.PropertyName = "Text") <> (Column.DataType Is GetType(String)) Then Continue For
-                Dim Value As Object = CallByName(Child, Link.PropertyName, CallType.Get)
-                If TypeOf Value Is String AndAlso Column.DataType IsNot GetType(String) Then
-                    If Trim(Value) = "" Then
-                        Value = DBNull.Value
-                    ElseIf Column.DataType Is GetType(Date) Then
-                        Value = CDate(Value)
-                    ElseIf Column.DataType IsNot GetType(Boolean) Then
-                        Value = Convert.ChangeType(Decimal.Parse(Value, Globalization.NumberStyles.Any), Column.DataType)
-                    End If
+        Dim Links As New List(Of Binding)
+        CollectBindings(Parent, Links)
+        For Each Link As Binding In Links.OrderBy(Function(b) If(TypeOf b.Control Is Label, 0, 1))
+            Dim Row As DataRowView = Link.BindingManagerBase.Current
+            Dim Column As DataColumn = Row.Row.Table.Columns(Link.BindingMemberInfo.BindingField)
+            ' A date picker gives a text column the date as it shows it, and a date column its value.
+            If TypeOf Link.Control Is DateTimePicker AndAlso (Link.PropertyName = "Text") <> (Column.DataType Is GetType(String)) Then Continue For
+            Dim Value As Object = CallByName(Link.Control, Link.PropertyName, CallType.Get)
+            If TypeOf Value Is String AndAlso Column.DataType IsNot GetType(String) Then
+                If Trim(Value) = "" Then
+                    Value = DBNull.Value
+                ElseIf Column.DataType Is GetType(Date) Then
+                    Value = CDate(Value)
+                ElseIf Column.DataType IsNot GetType(Boolean) Then
+                    Value = Convert.ChangeType(Decimal.Parse(Value, Globalization.NumberStyles.Any), Column.DataType)
                 End If
-                Row(Column.ColumnName) = Value
+            End If
+            Row(Column.ColumnName) = Value
+        Next
+    End Sub
+
+    Private Sub CollectBindings(ByVal Parent As Control, ByVal Links As List(Of Binding))
+        For Each Child As Control In Parent.Controls
+            For Each Link As Binding In Child.DataBindings
+                If Link.DataSourceUpdateMode <> DataSourceUpdateMode.Never AndAlso Link.BindingManagerBase IsNot Nothing _
+                    AndAlso Link.BindingManagerBase.Count > 0 AndAlso Link.PropertyName <> "SelectedItem" AndAlso Link.PropertyName <> "Tag" _
+                    AndAlso Not (TypeOf Child Is Label AndAlso Not Child.Visible) Then Links.Add(Link)
             Next
-            PullBoundValues(Child)
+            CollectBindings(Child, Links)
         Next
     End Sub
     'CallProcess Subroutine: runs the program at the given path and waits for it to exit

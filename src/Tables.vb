@@ -136,6 +136,7 @@ Public Class Tables
         Try
             ' Before any row of the table list is entered, curBindingSource is Nothing. The
             ' resulting exception is shown, and the Allowance update below does not run.
+            PullBoundValues(Me)
             curBindingSource.EndEdit()
             curTableAdapter.Update(Me.EzWagezDataSet)
             AllowanceBindingSource.EndEdit()
@@ -214,6 +215,7 @@ Public Class Tables
         Try
             ' Validate runs first so the focused box pushes its text into the bound row before
             ' EndEdit and Update.
+            PullBoundValues(Me)
             Me.Validate()
             Me.AEICBindingSource.EndEdit()
             Me.AEICTableAdapter.Update(Me.EzWagezDataSet)
@@ -230,6 +232,7 @@ Public Class Tables
     ''' </summary>
     Private Sub ToolStripButton1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButtonSaveAllowance.Click
         Try
+            PullBoundValues(Me)
             Me.Validate()
             Me.AllowanceBindingSource.EndEdit()
             Me.AllowanceTableAdapter.Update(Me.EzWagezDataSet)

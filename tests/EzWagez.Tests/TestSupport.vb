@@ -95,7 +95,7 @@ Public Module TestSupport
     ''' <summary>
     ''' Runs an action that opens modal windows (message boxes, input boxes, dialogs) and answers
     ''' each with the next of the given answers: the text of a button to press, or "=text" to type
-    ''' into the window's text box and press OK, each led by "choice>" to pick a radio button or
+    ''' into the window's text box and press OK ("=text|Open" presses Open), each led by "choice>" to pick a radio button or
     ''' list item first, or "Close()" to close the window. A window beyond the answers fails the test.
     ''' Returns what each answered window showed.
     ''' </summary>
@@ -107,49 +107,14 @@ Public Module TestSupport
         Dim Clock As New System.Windows.Forms.Timer With {.Interval = 150}
         AddHandler Clock.Tick, _
             Sub()
-                For Each Window As Form In Application.OpenForms.Cast(Of Form).ToList()
-                    If Before.Contains(Window) OrElse Not Window.Visible OrElse Not Window.Modal Then Continue For
-                    Before.Add(Window)
-                    Dim Shown As String = Window.Text & ": " & WindowText(Window)
-                    Dim Buttons = AllControls(Window).OfType(Of Button).ToList()
-                    If Pending.Count = 0 Then
-                        Unexpected.Add(Shown)
-                        Buttons.Last().PerformClick()
-                        Exit For
-                    End If
-                    Seen.Add(Shown)
-                    Dim Answer As String = Pending.Dequeue()
-                    Dim Choices() As String = Answer.Split(">"c)
-                    For Each Choice In Choices.Take(Choices.Length - 1)
-                        For Each Item As Control In AllControls(Window)
-                            If TypeOf Item Is RadioButton AndAlso Item.Text = Choice Then CType(Item, RadioButton).Checked = True
-                            If TypeOf Item Is ListBox Then CType(Item, ListBox).SelectedItem = CType(Item, ListBox).Items.Cast(Of Object).FirstOrDefault(Function(o) CStr(o) = Choice)
-                        Next
-                    Next
-                    Answer = Choices.Last()
-                    If Answer = "Close()" Then
+                Try
+                    AnswerWindows(Before, Pending, Answers, Seen, Unexpected)
+                Catch ex As Exception
+                    Unexpected.Add(ex.Message)
+                    For Each Window As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).ToList()
                         Window.Close()
-                        Exit For
-                    End If
-                    If Answer.StartsWith("=") Then
-                        AllControls(Window).OfType(Of TextBox).First().Text = Answer.Substring(1)
-                        Answer = "OK"
-                    End If
-                    Dim Pressed = Buttons.FirstOrDefault(Function(b) b.Visible AndAlso b.Text.Replace("&", "") = Answer)
-                    If Pressed Is Nothing Then
-                        ' The window is still at work: look again at the next tick.
-                        Before.Remove(Window)
-                        Seen.RemoveAt(Seen.Count - 1)
-                        Dim Rest As New List(Of String)(Pending)
-                        Pending.Clear()
-                        For Each Item In {Answers(Answers.Length - Rest.Count - 1)}.Concat(Rest)
-                            Pending.Enqueue(Item)
-                        Next
-                        Exit For
-                    End If
-                    Pressed.PerformClick()
-                    Exit For
-                Next
+                    Next
+                End Try
             End Sub
         Clock.Start()
         Try
@@ -167,6 +132,58 @@ Public Module TestSupport
         Assert.True(Pending.Count = 0, "Windows not seen; answered: " & String.Join(" | ", Seen))
         Return Seen
     End Function
+
+    Private Sub AnswerWindows(ByVal Before As HashSet(Of Form), ByVal Pending As Queue(Of String), ByVal Answers() As String, _
+                              ByVal Seen As List(Of String), ByVal Unexpected As List(Of String))
+        For Each Window As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If Before.Contains(Window) OrElse Not Window.Visible OrElse Not Window.Modal Then Continue For
+            Before.Add(Window)
+            Dim Shown As String = Window.Text & ": " & WindowText(Window)
+            Dim Buttons = AllControls(Window).OfType(Of Button).ToList()
+            If Pending.Count = 0 Then
+                Unexpected.Add(Shown)
+                Buttons.Last().PerformClick()
+                Exit For
+            End If
+            Seen.Add(Shown)
+            Dim Answer As String = Pending.Dequeue()
+            Dim Choices() As String = Answer.Split(">"c)
+            For Each Choice In Choices.Take(Choices.Length - 1)
+                For Each Item As Control In AllControls(Window)
+                    If TypeOf Item Is RadioButton AndAlso Item.Text = Choice Then CType(Item, RadioButton).Checked = True
+                    If TypeOf Item Is ListBox Then CType(Item, ListBox).SelectedItem = CType(Item, ListBox).Items.Cast(Of Object).FirstOrDefault(Function(o) CStr(o) = Choice)
+                Next
+            Next
+            Answer = Choices.Last()
+            If Answer = "Close()" Then
+                Window.Close()
+                Exit For
+            End If
+            If Answer.StartsWith("=") Then
+                Dim Typed() As String = (Answer.Substring(1) & "|OK").Split("|"c)
+                AllControls(Window).Where(Function(c) TypeOf c Is TextBox OrElse c.GetType() Is GetType(ComboBox)).OrderBy(Function(c) c.Top).First().Text = Typed(0)
+                Answer = Typed(1)
+            End If
+            Dim Pressed = Buttons.FirstOrDefault(Function(b) b.Text.Replace("&", "") = Answer)
+            If Pressed Is Nothing Then
+                Unexpected.Add("no button " & Answer & " in " & Shown)
+                Buttons.Last().PerformClick()
+                Exit For
+            ElseIf Not Pressed.Visible Then
+                ' The window is still at work: look again at the next tick.
+                Before.Remove(Window)
+                Seen.RemoveAt(Seen.Count - 1)
+                Dim Rest As New List(Of String)(Pending)
+                Pending.Clear()
+                For Each Item In {Answers(Answers.Length - Rest.Count - 1)}.Concat(Rest)
+                    Pending.Enqueue(Item)
+                Next
+                Exit For
+            End If
+            Pressed.PerformClick()
+            Exit For
+        Next
+    End Sub
 
     ''' <summary>The labels of a window, or the message a message box draws.</summary>
     Private Function WindowText(ByVal Window As Form) As String
