@@ -208,7 +208,9 @@ Public Class EzPayroll
     End Sub
     Private Sub ModifyTaxTablesToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ModifyTaxTablesToolStripMenuItem.Click
         Try
-            Dim moTabs As New Tables
+            ' The shared Tables form keeps its "Modified" mark after it closes, for the save
+            ' prompt on exit.
+            Dim moTabs As Tables = My.Forms.Tables
             ' The main window is hidden while the Tables dialog is open and shown again once it
             ' closes.
             Me.Visible = False
@@ -335,7 +337,7 @@ Public Class EzPayroll
     End Sub
 
     Private Sub ModifyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ModifyToolStripMenuItem.Click
-        Dim moTabs As New Tables()
+        Dim moTabs As Tables = My.Forms.Tables
         moTabs.ShowDialog()
 
     End Sub

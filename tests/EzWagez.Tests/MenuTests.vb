@@ -83,3 +83,52 @@ Public Class MenuTests
         End Try
     End Sub
 End Class
+
+Public Class PagesAndExitTests
+
+    <Fact>
+    Public Sub UpgradeHelpAndHomePageOpenTheBrowserFormWithTheMenusOff()
+        FreshStart()
+        MyStat.InternalInfo.PID = "EQWER1231"
+        Dim Host As EzPayroll = EzWagez.My.MyProject.Forms.EzPayroll
+        ' The main window can't be shown behind the licence gate, so a window it hosts is not
+        ' shown either: its Load and FormClosed run here as showing and closing it would run them.
+        Dim Flags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
+        Dim RaiseLoad = GetType(Form).GetMethod("OnLoad", Flags)
+        Dim RaiseClosed = GetType(Form).GetMethod("OnFormClosed", Flags)
+        For Each Item In {Host.ToolStripMenuItemUpgrade, Host.ToolStripMenuItemHelp, Host.HomePageToolStripMenuItem}
+            Answering(Sub() Item.PerformClick(), If(Item Is Host.ToolStripMenuItemUpgrade, {"No"}, {}))
+            Dim Page As Upgrade = EzWagez.My.MyProject.Forms.Upgrade
+            Assert.Same(Host, Page.MdiParent)
+            Assert.Equal(If(Item Is Host.ToolStripMenuItemUpgrade, "Upgrade", If(Item Is Host.ToolStripMenuItemHelp, "Help", "Home")), Page.Tag)
+            Answering(Sub() RaiseLoad.Invoke(Page, {EventArgs.Empty}))
+            Assert.False(Host.ToolStripMenuItemUpgrade.Enabled)
+            Assert.False(Host.ToolStripMenuItemHelp.Enabled)
+            Assert.False(Host.ToolStrip.Enabled)
+            Answering(Sub() RaiseClosed.Invoke(Page, {New FormClosedEventArgs(CloseReason.UserClosing)}))
+            EzWagez.My.MyProject.Forms.Upgrade = Nothing
+            Assert.True(Host.ToolStripMenuItemUpgrade.Enabled)
+            Assert.True(Host.ToolStrip.Enabled)
+            Assert.Same(Host, EzWagez.My.MyProject.Forms.Main.MdiParent)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub ExitAsksToSaveUnsavedTablesAndStartsNoUninstaller()
+        FreshStart()
+        Dim Host As EzPayroll = EzWagez.My.MyProject.Forms.EzPayroll
+        ' The main window closes as Exit closes it; the licence gate keeps it from being shown here.
+        Dim RaiseFormClosing = GetType(Form).GetMethod("OnFormClosing", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        Dim Closing As New FormClosingEventArgs(CloseReason.ApplicationExitCall, False)
+        Answering(Sub() RaiseFormClosing.Invoke(Host, {Closing}))
+        Assert.False(Closing.Cancel)
+
+        EzWagez.My.MyProject.Forms.Tables.DetailGridView.Tag = "Modified"
+        Dim Shown = Answering(Sub() RaiseFormClosing.Invoke(Host, {Closing}), "Cancel")
+        Assert.Contains("Would you like to save your changes before exiting?", Shown(0))
+        Assert.True(Closing.Cancel)
+        Closing = New FormClosingEventArgs(CloseReason.ApplicationExitCall, False)
+        Answering(Sub() RaiseFormClosing.Invoke(Host, {Closing}), "No")
+        Assert.False(Closing.Cancel)
+    End Sub
+End Class

@@ -12,7 +12,7 @@ Public Module TestSupport
     ''' <summary>The folder of the test program, which holds the pristine EzWagez.mdb.</summary>
     Public ReadOnly Property ProgramFolder() As String
         Get
-            Return AppDomain.CurrentDomain.BaseDirectory
+            Return Path.GetDirectoryName(New Uri(GetType(TestSupport).Assembly.CodeBase).LocalPath)
         End Get
     End Property
 
@@ -32,17 +32,28 @@ Public Module TestSupport
 
     ''' <summary>As a restart of the program: new forms and state on the same database.</summary>
     Public Sub FreshStartKeepingData()
+        DropForms()
+        MyStat = New SystemStatus
+        MyStat.GetSystemInfo()
+    End Sub
+
+    ''' <summary>
+    ''' Disposes the program's forms, here and when the tests end, so that none is left for
+    ''' Mono's finalizer to dispose after the display has gone.
+    ''' </summary>
+    Private Sub DropForms()
+        Static Hooked As Boolean
+        If Not Hooked Then AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() DropForms()
+        Hooked = True
         For Each OpenForm As Form In Application.OpenForms.Cast(Of Form).ToList()
             OpenForm.Dispose()
         Next
-        With EzWagez.My.MyProject.Forms
-            .Main = Nothing
-            .EzPayroll = Nothing
-            .Tables = Nothing
-            .Upgrade = Nothing
-        End With
-        MyStat = New SystemStatus
-        MyStat.GetSystemInfo()
+        Dim Forms As Object = EzWagez.My.MyProject.Forms
+        For Each Kept In Forms.GetType().GetProperties().Where(Function(p) GetType(Form).IsAssignableFrom(p.PropertyType))
+            Kept.SetValue(Forms, Nothing)
+        Next
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
     End Sub
 
     ''' <summary>Runs SQL on the test's database with the values as parameters @p0, @p1, ...</summary>
