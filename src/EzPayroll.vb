@@ -355,6 +355,8 @@ Public Class EzPayroll
             Main.EmployeesDataGridView.Tag = "Current"
             ' The two filters split rows on the Status text. The grid Tag set alongside them is
             ' read by the PayChecks button.
+            ' Mono keeps a position past the end of a list that a filter shortens.
+            If Main.EmployeesBindingSource.Count > 0 Then Main.EmployeesBindingSource.Position = 0
             Main.EmployeesBindingSource.Filter = "Status='Active'"
             ' Both items check on click. Unchecking the other keeps only one view checked in the
             ' menu.
@@ -370,6 +372,8 @@ Public Class EzPayroll
             Dim newstyle As New Font(Main.EmployeesDataGridView.DefaultCellStyle.Font, FontStyle.Italic)
             Main.EmployeesDataGridView.Tag = "Former"
             Main.EmployeesDataGridView.DefaultCellStyle.Font = newstyle
+            ' Mono keeps a position past the end of a list that a filter shortens.
+            If Main.EmployeesBindingSource.Count > 0 Then Main.EmployeesBindingSource.Position = 0
             Main.EmployeesBindingSource.Filter = "Status<>'Active'"
             CurrentEmployeesToolStripMenuItem.Checked = False
         Catch ex As Exception

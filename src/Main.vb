@@ -152,6 +152,8 @@ Public Class Main
                 ' removing the current row until the count is zero deletes every check for the
                 ' employee.
                 With Me.WagesBindingSource
+                    ' Mono keeps a position past the end of a list that a filter shortens.
+                    If .Count > 0 Then .Position = 0
                     .Filter = "EmployeeID='" & EmployeesBindingSource.Current("SSN") & "'"
                     .MoveFirst()
                 End With
@@ -417,8 +419,12 @@ Public Class Main
         Try
             ' With no current employee, the filter EmployeeID='' shows no checks.
             If EmployeesBindingSource.Current Is Nothing Then
+                ' Mono keeps a position past the end of a list that a filter shortens.
+                If Me.WagesBindingSource.Count > 0 Then Me.WagesBindingSource.Position = 0
                 Me.WagesBindingSource.Filter = "EmployeeID=''"
             Else
+                ' Mono keeps a position past the end of a list that a filter shortens.
+                If WagesBindingSource.Count > 0 Then WagesBindingSource.Position = 0
                 WagesBindingSource.Filter = "EmployeeID='" & EmployeesBindingSource.Current("SSN") & "'"
             End If
         Catch ex As Exception

@@ -11,6 +11,8 @@ Partial Public Class PayChecks
             ' The company-wide filter drops the EmployeeID clause, so the loop below sums every
             ' employee's checks in the selected period. The employee filter is saved above and put
             ' back afterward.
+            ' Mono keeps a position past the end of a list that a filter shortens.
+            If WagesBindingSource.Count > 0 Then WagesBindingSource.Position = 0
             WagesBindingSource.Filter = "CurYear=" & QtrToShow.curYear & " And PayPeriodEnding >= #" & QtrToShow.StartDate & "# And PayPeriodEnding < #" & QtrToShow.EndDate & "#"
             'Compute Company Totals
             For i = 0 To WagesBindingSource.Count - 1
@@ -31,6 +33,8 @@ Partial Public Class PayChecks
             ' This restore must happen before the employee loop, which relies on the
             ' EmployeeID-scoped filter from SetWagesBindingSourceFilter. The YTD figures therefore
             ' cover the selected quarter or year, not always the full year.
+            ' Mono keeps a position past the end of a list that a filter shortens.
+            If WagesBindingSource.Count > 0 Then WagesBindingSource.Position = 0
             WagesBindingSource.Filter = TempFilter
             'Now Get Employee totals
             For j = 0 To WagesBindingSource.Count - 1
@@ -189,6 +193,8 @@ Partial Public Class PayChecks
         Try
             ' This needs a current employee and QtrToShow dates that have already been set. If
             ' Current is Nothing, the resulting exception is caught here.
+            ' Mono keeps a position past the end of a list that a filter shortens.
+            If WagesBindingSource.Count > 0 Then WagesBindingSource.Position = 0
             WagesBindingSource.Filter = "EmployeeID='" & EmployeesBindingSource.Current("SSN") & "'  And CurYear=" & QtrToShow.curYear & " And PayPeriodEnding >= #" & QtrToShow.StartDate & "# And PayPeriodEnding < #" & QtrToShow.EndDate & "#"
         Catch ex As Exception
             MsgBox(ex.Message)
