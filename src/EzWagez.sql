@@ -7,12 +7,12 @@ CREATE TABLE [AEIC] (
   [TableName] TEXT,
   [Amount1] NUMERIC,
   [Amount2] NUMERIC,
-  [PaymentAmt] REAL
+  [PaymentAmt] DOUBLE
 );
 CREATE TABLE [AEICPerc] (
   [RecID] INTEGER PRIMARY KEY,
-  [Perc1] REAL,
-  [Perc2] REAL,
+  [Perc1] DOUBLE,
+  [Perc2] DOUBLE,
   [SingleCap] NUMERIC,
   [MarriedCap] NUMERIC
 );
@@ -46,56 +46,56 @@ CREATE TABLE [MarriedBiWeekly] (
   [Minimum] NUMERIC,
   [Maximum] NUMERIC,
   [MinDue] NUMERIC,
-  [Percentage] REAL
+  [Percentage] DOUBLE
 );
 CREATE TABLE [MarriedSemiMonthly] (
   [ID] INTEGER PRIMARY KEY AUTOINCREMENT,
   [Minimum] NUMERIC,
   [Maximum] NUMERIC,
   [MinDue] NUMERIC,
-  [Percentage] REAL
+  [Percentage] DOUBLE
 );
 CREATE TABLE [MarriedWeekly] (
   [ID] INTEGER PRIMARY KEY AUTOINCREMENT,
   [Minimum] NUMERIC,
   [Maximum] NUMERIC,
   [MinDue] NUMERIC,
-  [Percentage] REAL
+  [Percentage] DOUBLE
 );
 CREATE TABLE [SingleBiWeekly] (
   [ID] INTEGER PRIMARY KEY AUTOINCREMENT,
   [Minimum] NUMERIC,
   [Maximum] NUMERIC,
   [MinDue] NUMERIC,
-  [Percentage] REAL
+  [Percentage] DOUBLE
 );
 CREATE TABLE [SingleDaily] (
   [ID] INTEGER PRIMARY KEY AUTOINCREMENT,
   [Minimum] NUMERIC,
   [Maximum] NUMERIC,
   [MinDue] NUMERIC,
-  [Percentage] REAL
+  [Percentage] DOUBLE
 );
 CREATE TABLE [SingleMonthly] (
   [ID] INTEGER PRIMARY KEY AUTOINCREMENT,
   [Minimum] NUMERIC,
   [Maximum] NUMERIC,
   [MinDue] NUMERIC,
-  [Percentage] REAL
+  [Percentage] DOUBLE
 );
 CREATE TABLE [SingleSemiMonthly] (
   [ID] INTEGER PRIMARY KEY AUTOINCREMENT,
   [Minimum] NUMERIC,
   [Maximum] NUMERIC,
   [MinDue] NUMERIC,
-  [Percentage] REAL
+  [Percentage] DOUBLE
 );
 CREATE TABLE [SingleWeekly] (
   [ID] INTEGER PRIMARY KEY AUTOINCREMENT,
   [Minimum] NUMERIC,
   [Maximum] NUMERIC,
   [MinDue] NUMERIC,
-  [Percentage] REAL
+  [Percentage] DOUBLE
 );
 CREATE TABLE [TaxCodes] (
   [Row] INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -116,8 +116,8 @@ CREATE TABLE [Wages] (
   [Medicare] NUMERIC,
   [AEIC] NUMERIC,
   [CheckDate] DATETIME,
-  [Hours] REAL,
-  [OverTimeHours] REAL,
+  [Hours] DOUBLE,
+  [OverTimeHours] DOUBLE,
   [Net] NUMERIC,
   [Notes] TEXT
 );
@@ -156,14 +156,14 @@ CREATE TABLE [MarriedDaily] (
   [Minimum] NUMERIC,
   [Maximum] NUMERIC,
   [MinDue] NUMERIC,
-  [Percentage] REAL
+  [Percentage] DOUBLE
 );
 CREATE TABLE [MarriedMonthly] (
   [ID] INTEGER PRIMARY KEY AUTOINCREMENT,
   [Minimum] NUMERIC,
   [Maximum] NUMERIC,
   [MinDue] NUMERIC,
-  [Percentage] REAL
+  [Percentage] DOUBLE
 );
 CREATE TABLE [Allowance] (
   [RecID] REAL PRIMARY KEY,
@@ -172,8 +172,8 @@ CREATE TABLE [Allowance] (
   [Biweekly] NUMERIC,
   [Semimonthly] NUMERIC,
   [Monthly] NUMERIC,
-  [SS] REAL,
-  [Medicare] REAL,
+  [SS] DOUBLE,
+  [Medicare] DOUBLE,
   [SSCap] NUMERIC,
   [SUTAcap] NUMERIC
 );
