@@ -28,12 +28,13 @@ Public Class EmployeesTests
         Assert.Equal(2, Screen.WagesBindingSource.Count)
 
         Dim Host As EzPayroll = EzWagez.My.MyProject.Forms.EzPayroll
-        Host.FormerEmployeesToolStripMenuItem.PerformClick()
-        Settle()
+        Answering(Sub() Host.FormerEmployeesToolStripMenuItem.PerformClick())
         Assert.Equal(1, Screen.EmployeesBindingSource.Count)
-        Host.CurrentEmployeesToolStripMenuItem.PerformClick()
-        Settle()
+        Assert.Equal("1 Former Employee", Header(Screen))
+        Assert.Equal("Cy  Orr", Screen.EmployeesBindingSource.Current("FormattedName"))
+        Answering(Sub() Host.CurrentEmployeesToolStripMenuItem.PerformClick())
         Assert.Equal(2, Screen.EmployeesBindingSource.Count)
+        Assert.Equal("2 Current Employees", Header(Screen))
 
         ' With no former employee, the header says so when the list is read.
         Screen.Close()

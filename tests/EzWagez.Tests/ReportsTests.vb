@@ -83,4 +83,14 @@ Public Class ReportsTests
         ' The title, the header and three employees.
         Assert.Equal(5, InkedLines(First(0)))
     End Sub
+
+    <Fact>
+    Public Sub PrintScreenOpensThePrintDialogWithoutPrintToFile()
+        Dim Checks As PayChecks = OpenWithChecks(1, 1)
+        Answering(Sub() Checks.ToolStripButtonPrtScr.PerformClick(), "Cancel")
+        Assert.False(Checks.PrintDialog1.AllowPrintToFile)
+        Dim Screen As Main = EzWagez.My.MyProject.Forms.Main
+        Answering(Sub() Screen.PrintToolStripButton.PerformClick(), "Cancel")
+        Assert.False(Screen.PrintDialog1.AllowPrintToFile)
+    End Sub
 End Class
