@@ -215,6 +215,8 @@ Public Class Main
             Me.EmployeesTableAdapter.Fill(Me.EzWagezDataSet.Employees)
             Me.EmployeesBindingSource.Position = EmployeesBindingSource.Find("SSN", strSSN)
             EnableEditing(False)
+            ' Mono's grid takes no rows in while it is disabled for editing; this shows them.
+            Me.EmployeesBindingSource.ResetBindings(False)
 
         Catch dce As ConstraintException
             Clipboard.Clear()

@@ -83,8 +83,9 @@ Module Module1
     End Sub
     ''' <summary>
     ''' Writes the values that a form's bound controls show into their current rows, as .NET does
-    ''' when an edit ends and Mono does not. Labels go first and hidden labels not at all, so a
-    ''' box that edits a field wins over a label that shows it. Currency text such as "$1,234.50"
+    ''' when an edit ends and Mono does not. Labels go first, and hidden labels and controls
+    ''' hidden on a shown form not at all, so a box that edits a field wins over a label that
+    ''' shows it. Currency text such as "$1,234.50"
     ''' is read as a number, and an empty text as no value.
     ''' </summary>
     Public Sub PullBoundValues(ByVal Parent As Control)
@@ -114,7 +115,7 @@ Module Module1
             For Each Link As Binding In Child.DataBindings
                 If Link.DataSourceUpdateMode <> DataSourceUpdateMode.Never AndAlso Link.BindingManagerBase IsNot Nothing _
                     AndAlso Link.BindingManagerBase.Count > 0 AndAlso Link.PropertyName <> "SelectedItem" AndAlso Link.PropertyName <> "Tag" _
-                    AndAlso Not (TypeOf Child Is Label AndAlso Not Child.Visible) Then Links.Add(Link)
+                    AndAlso Not (Not Child.Visible AndAlso (TypeOf Child Is Label OrElse Parent.Visible)) Then Links.Add(Link)
             Next
             CollectBindings(Child, Links)
         Next
