@@ -119,10 +119,10 @@ Public Class Main
     End Sub
 
     Private Sub BindingNavigatorCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorCancel.Click
-        ' Tag is "New" only after NewToolStripButton_Click and "" after Open. Only a row added for
-        ' a new employee is removed; an edited row stays and its controls are reread from the
-        ' source.
-        If Me.BindingNavigatorCancel.Tag = "New" Then EmployeesBindingSource.Remove(EmployeesBindingSource.Current)
+        ' Tag is "New" only after NewToolStripButton_Click and "" after Open. A row added for a
+        ' new employee is removed; an opened row gets back its stored values, which its controls
+        ' then reread from the source.
+        If Me.BindingNavigatorCancel.Tag = "New" Then EmployeesBindingSource.Remove(EmployeesBindingSource.Current) Else CType(EmployeesBindingSource.Current, DataRowView).Row.RejectChanges()
         EmployeesBindingSource.ResetBindings(False)
         EnableEditing(False)
     End Sub

@@ -70,6 +70,7 @@ Public Class EmployeesTests
         Dim Stored As DataTable = Query("SELECT FormattedName, Rate, OvertimeRate, Status, PayType FROM Employees WHERE SSN = '123-45-6789'")
         Assert.Equal(1, Stored.Rows.Count)
         Assert.Equal("Jo Q Smith", Stored.Rows(0)("FormattedName"))
+        Assert.Equal(Format(Today, "d"), Query("SELECT TerminationDate FROM Employees WHERE SSN = '123-45-6789'").Rows(0)(0))
         Assert.Equal(12.5D, CDec(Stored.Rows(0)("Rate")))
         Assert.Equal("123-45-6789", Screen.EmployeesBindingSource.Current("SSN"))
         Assert.True(Screen.NewToolStripButton.Visible)
@@ -84,7 +85,7 @@ Public Class EmployeesTests
     End Sub
 
     <Fact>
-    Public Sub OpenChangeAndSave()
+    Public Sub OpenChangeSaveAndCancel()
         FreshStart()
         AddEmployee("111-11-1111", "Ann", "Lee", "Active", Rate:=10D)
         Dim Screen As Main = OpenMain()
@@ -92,6 +93,15 @@ Public Class EmployeesTests
         Type(Screen.RateTextBox, "11")
         Answering(Sub() Screen.SaveToolStripButton.PerformClick())
         Assert.Equal(11D, CDec(Query("SELECT Rate FROM Employees").Rows(0)(0)))
+
+        ' Cancel after Open puts back the record as stored, even a field already left.
+        Answering(Sub() Screen.OpenToolStripButton.PerformClick())
+        Type(Screen.LastNameTextBox, "Changed")
+        Screen.LastNameTextBox.DataBindings(0).WriteValue()
+        Answering(Sub() Screen.BindingNavigatorCancel.PerformClick())
+        Assert.Equal("Lee", Screen.LastNameTextBox.Text)
+        Assert.Equal("Lee", Screen.EmployeesBindingSource.Current("LastName"))
+        Assert.True(Screen.NewToolStripButton.Visible)
 
     End Sub
 
