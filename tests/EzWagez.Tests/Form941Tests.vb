@@ -4,12 +4,8 @@ Public Class Form941Tests
 
     ''' <summary>PayChecks on the first quarter, with the Form 941 its 941 button opens.</summary>
     Private Shared Function OpenForm941(ByRef Checks As PayChecks) As Form941
-        Dim Screen As Main = EzWagez.My.MyProject.Forms.Main
-        Screen.Show()
-        Settle()
-        Checks = New PayChecks
+        Checks = OpenPayChecks()
         Dim Opened As PayChecks = Checks
-        Answering(Sub() Opened.Show())
         Answering(Sub() Opened.ToolStripButtonDuration.PerformClick(), "1st Quarter>OK")
         Dim Form As New Form941 With {.Text = Checks.ToolStripButtonDuration.Text & " " & ThisYear, .QtrNo = ThisYear & 1}
         Answering(Sub() Form.Show())

@@ -1,16 +1,5 @@
 Public Class PayChecksTests
 
-    ''' <summary>The main screen on the given employee, and PayChecks opened on it as the Paychecks button does.</summary>
-    Private Shared Function OpenPayChecks(ByVal SSN As String) As PayChecks
-        Dim Screen As Main = EzWagez.My.MyProject.Forms.Main
-        Screen.Show()
-        Settle()
-        Screen.EmployeesBindingSource.Position = Screen.EmployeesBindingSource.Find("SSN", SSN)
-        Dim Checks As New PayChecks
-        Answering(Sub() Checks.Show())
-        Return Checks
-    End Function
-
     ''' <summary>New, the hours or gross typed in, then Calculate.</summary>
     Private Shared Sub NewCheck(ByVal Checks As PayChecks, ByVal CheckNo As String, Optional ByVal Hours As String = Nothing, _
                                 Optional ByVal OvertimeHours As String = "", Optional ByVal Gross As String = Nothing)

@@ -47,12 +47,7 @@ Public Class ReportsTests
                 AddCheck(SSN, E * 1000 + C, New Date(ThisYear, 1, 1).AddDays(C), 100D + C, 10D, 6.2D, 1.45D)
             Next
         Next
-        Dim Screen As Main = EzWagez.My.MyProject.Forms.Main
-        Screen.Show()
-        Settle()
-        Dim Checks As New PayChecks
-        Answering(Sub() Checks.Show())
-        Return Checks
+        Return OpenPayChecks()
     End Function
 
     <Fact>

@@ -87,6 +87,17 @@ Public Module TestSupport
                 CheckNo, CheckDate, CheckDate.Year, SSN, Tips, Gross, Fed, SS, Medicare, AEIC, Gross - Fed - SS - Medicare + AEIC)
     End Sub
 
+    ''' <summary>The main screen on the given employee (the first by default), and PayChecks opened on it as the Paychecks button does.</summary>
+    Public Function OpenPayChecks(Optional ByVal SSN As String = Nothing) As PayChecks
+        Dim Screen As Main = EzWagez.My.MyProject.Forms.Main
+        Screen.Show()
+        Settle()
+        If SSN IsNot Nothing Then Screen.EmployeesBindingSource.Position = Screen.EmployeesBindingSource.Find("SSN", SSN)
+        Dim Checks As New PayChecks
+        Answering(Sub() Checks.Show())
+        Return Checks
+    End Function
+
     ''' <summary>Types into a control as a user does.</summary>
     Public Sub Type(ByVal Box As Control, ByVal Text As String)
         If TypeOf Box Is TextBoxBase Then CType(Box, TextBoxBase).Modified = True
