@@ -64,6 +64,14 @@ Public Class EmployeesTests
         Type(Screen.FirstNameTextBox, "Jo")
         Type(Screen.RateTextBox, "12.5")
         Type(Screen.OvertimeRateTextBox, "18.75")
+        Screen.cboStatus.SelectedIndex = 1
+        Screen.DateTimePickerStart.Value = #3/1/2008#
+        Screen.DateTimePickerEnd.Value = #2/1/2008#
+        Refused(Screen.DateTimePickerEnd)
+        Screen.cboStatus.SelectedIndex = 0
+        Screen.cboPaytype.SelectedIndex = 1
+        Refused(Screen.cboPayperiod)
+        Screen.cboPaytype.SelectedIndex = 0
         Type(Screen.MITextBox, "Q")
 
         Answering(Sub() Screen.SaveToolStripButton.PerformClick())

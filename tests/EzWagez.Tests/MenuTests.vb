@@ -69,6 +69,12 @@ Public Class MenuTests
             Form.btnNext.PerformClick()
             Assert.Equal("Your Comments/Questions ", Form.TabPage1.Text)
             Form.TextBoxComments.Text = "How do I print checks?"
+            ' With the site down the message stays unsent and the form open.
+            WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:18090/")
+            Dim Down = Answering(Sub() Form.btnNext.PerformClick(), "Cancel")
+            Assert.Contains("No Internet Connection", Down(0))
+            Assert.False(Form.IsDisposed)
+            WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:18089/")
             Dim Shown = Answering(Sub() Form.btnNext.PerformClick(), "Ok")
             Assert.Contains("Your Email has been sent", Shown(0))
             Assert.True(Form.IsDisposed)

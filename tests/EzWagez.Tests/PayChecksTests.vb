@@ -45,6 +45,17 @@ Public Class PayChecksTests
     End Function
 
     <Fact>
+    Public Sub PaychecksWithNoEmployeeShowsItsTip()
+        FreshStart()
+        Dim Screen As Main = EzWagez.My.MyProject.Forms.Main
+        Answering(Sub() Screen.Show())
+        Dim Host As EzPayroll = EzWagez.My.MyProject.Forms.EzPayroll
+        Answering(Sub() Host.ToolStripButtonPaychecks.PerformClick())
+        Assert.Equal("You Must Add an Employee", Screen.ToolTip1.ToolTipTitle)
+        Assert.DoesNotContain(Application.OpenForms.Cast(Of Form), Function(f) TypeOf f Is PayChecks)
+    End Sub
+
+    <Fact>
     Public Sub AMarriedMonthlySalariedCheckIsWithheldFromItsTable()
         FreshStart()
         AddEmployee("222-22-2222", "Bob", "Ray", "Active", "Salaried", "Monthly", "Married", 2, 48000D)
@@ -134,17 +145,24 @@ Public Class PayChecksTests
         AddCheck("111-11-1111", 2, New Date(ThisYear, 5, 1), 500D, 50D, 31D, 7.25D)
         AddCheck("222-22-2222", 3, New Date(ThisYear, 2, 1), 2000D, 200D, 124D, 29D)
         AddCheck("222-22-2222", 4, New Date(ThisYear - 1, 2, 1), 700D, 70D, 43.4D, 10.15D)
+        AddEmployee("333-33-3333", "Cy", "Orr", "Active")
+        AddCheck("333-33-3333", 5, New Date(ThisYear, 3, 1), 7500D)
         Dim Checks As PayChecks = OpenPayChecks("111-11-1111")
         Assert.Equal("$1,500.00", Checks.lblYTDGross.Text)
         Assert.Equal("$1,235.25", Checks.lblYTDNet.Text)
-        Assert.Equal("$3,500.00", Checks.lblCoGross.Text)
+        Assert.Equal("$11,000.00", Checks.lblCoGross.Text)
         Assert.Equal("$434.00", Checks.lblCoSS.Text)
         Assert.Equal("$101.50", Checks.lblCoMedicare.Text)
+        ' Only Cy's pay passes the 7,000 state unemployment cap, by 500.
+        Assert.Equal("$500.00", Checks.lblInExcessOfSutaCap.Text)
+        Assert.Equal("$10,500.00", Checks.lblTaxableWages.Text)
+        Assert.Equal(3, Checks.ListViewAll.Groups.Count)
+        Assert.Equal(4, Checks.ListViewAll.Items.Count)
 
         Answering(Sub() Checks.ToolStripButtonDuration.PerformClick(), "1st Quarter>OK")
         Assert.Equal("1st Quarter", Checks.ToolStripButtonDuration.Text)
         Assert.Equal("$1,000.00", Checks.lblYTDGross.Text)
-        Assert.Equal("$3,000.00", Checks.lblCoGross.Text)
+        Assert.Equal("$10,500.00", Checks.lblCoGross.Text)
         Assert.True(Checks.ToolStripButton941.Visible)
 
         Dim Shown = Answering(Sub() Checks.ToolStripButtonYear.PerformClick(), (ThisYear - 1) & ">OK")
