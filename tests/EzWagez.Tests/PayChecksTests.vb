@@ -1,18 +1,5 @@
 Public Class PayChecksTests
 
-    ''' <summary>New, the hours or gross typed in, then Calculate.</summary>
-    Private Shared Sub NewCheck(ByVal Checks As PayChecks, ByVal CheckNo As String, Optional ByVal Hours As String = Nothing, _
-                                Optional ByVal OvertimeHours As String = "", Optional ByVal Gross As String = Nothing)
-        Answering(Sub() Checks.NewToolStripButton.PerformClick())
-        Type(Checks.TextBoxCheckNo, CheckNo)
-        If Hours IsNot Nothing Then
-            Type(Checks.HoursTextBox, Hours)
-            Type(Checks.OvertimeHoursTextBox, OvertimeHours)
-        End If
-        If Gross IsNot Nothing Then Type(Checks.GrossTextBox, Gross)
-        Answering(Sub() Checks.btnCalculateCheck.PerformClick())
-    End Sub
-
     <Fact>
     Public Sub AnHourlyCheckIsCalculatedAndRecorded()
         FreshStart()

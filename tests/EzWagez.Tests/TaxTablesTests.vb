@@ -40,6 +40,13 @@ Public Class TaxTablesTests
         Assert.False(Form.IsDisposed)
         Answering(Sub() Form.Close(), "Yes")
         Assert.True(Form.IsDisposed)
+
+        ' The next check is withheld with what was saved: 40 x 12.50 = 500, less one allowance
+        ' of 70 = 430; 14.70 + 15% of (430 - 198) = 49.50.
+        AddEmployee("111-11-1111", "Ann", "Lee", "Active", "Hourly", "Weekly", "Single", 1, 12.5D)
+        Dim Checks As PayChecks = OpenPayChecks("111-11-1111")
+        NewCheck(Checks, "1", "40")
+        Assert.Equal("$49.50", Checks.lblFed2.Text)
     End Sub
 
     ''' <summary>A db.mdb beside the database, with the tables of EzWagez.mdb and a PID row.</summary>

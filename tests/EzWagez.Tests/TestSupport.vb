@@ -98,6 +98,18 @@ Public Module TestSupport
         Return Checks
     End Function
 
+    ''' <summary>New, the check number and any hours typed in, then Calculate.</summary>
+    Public Sub NewCheck(ByVal Checks As PayChecks, ByVal CheckNo As String, Optional ByVal Hours As String = Nothing, _
+                        Optional ByVal OvertimeHours As String = "")
+        Answering(Sub() Checks.NewToolStripButton.PerformClick())
+        Type(Checks.TextBoxCheckNo, CheckNo)
+        If Hours IsNot Nothing Then
+            Type(Checks.HoursTextBox, Hours)
+            Type(Checks.OvertimeHoursTextBox, OvertimeHours)
+        End If
+        Answering(Sub() Checks.btnCalculateCheck.PerformClick())
+    End Sub
+
     ''' <summary>Types into a control as a user does.</summary>
     Public Sub Type(ByVal Box As Control, ByVal Text As String)
         If TypeOf Box Is TextBoxBase Then CType(Box, TextBoxBase).Modified = True
