@@ -72,19 +72,18 @@ Public Module TestSupport
     Public Sub AddEmployee(ByVal SSN As String, ByVal First As String, ByVal Last As String, ByVal Status As String, _
                            Optional ByVal PayType As String = "Hourly", Optional ByVal PayPeriod As String = "Weekly", _
                            Optional ByVal FilingStatus As String = "Single", Optional ByVal Allowances As Integer = 0, _
-                           Optional ByVal Rate As Decimal = 10D, Optional ByVal AEIC As Boolean = False, Optional ByVal BothSpouses As Boolean = False)
+                           Optional ByVal Rate As Decimal = 10D, Optional ByVal AEIC As Boolean = False)
         Execute("INSERT INTO Employees (SSN, FirstName, MI, LastName, FormattedName, Status, Allowances, FilingStatus, PayPeriod, PayType, Rate, OvertimeRate, AEIC, BothSpousesFilingCert, HireDate, TerminationDate, DOB) " & _
-                "VALUES (@p0, @p1, '', @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p10, @p11, @p12, @p13, @p13, @p14)", _
-                SSN, First, Last, First & "  " & Last, Status, Allowances, FilingStatus, PayPeriod, PayType, Rate, Rate * 1.5D, AEIC, BothSpouses, "1/2/2008", #1/1/1980#)
+                "VALUES (@p0, @p1, '', @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p10, @p11, 0, @p12, @p12, @p13)", _
+                SSN, First, Last, First & "  " & Last, Status, Allowances, FilingStatus, PayPeriod, PayType, Rate, Rate * 1.5D, AEIC, "1/2/2008", #1/1/1980#)
     End Sub
 
     ''' <summary>A check as the Wages table stores one.</summary>
     Public Sub AddCheck(ByVal SSN As String, ByVal CheckNo As Integer, ByVal CheckDate As Date, ByVal Gross As Decimal, _
-                        Optional ByVal Fed As Decimal = 0D, Optional ByVal SS As Decimal = 0D, Optional ByVal Medicare As Decimal = 0D, _
-                        Optional ByVal AEIC As Decimal = 0D, Optional ByVal Tips As Decimal = 0D)
+                        Optional ByVal Fed As Decimal = 0D, Optional ByVal SS As Decimal = 0D, Optional ByVal Medicare As Decimal = 0D)
         Execute("INSERT INTO Wages (CheckNo, PayPeriodEnding, CurYear, EmployeeID, Tips, Gross, Fed, SS, Medicare, AEIC, CheckDate, Hours, OverTimeHours, Net, Notes) " & _
-                "VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p1, 0, 0, @p10, '')", _
-                CheckNo, CheckDate, CheckDate.Year, SSN, Tips, Gross, Fed, SS, Medicare, AEIC, Gross - Fed - SS - Medicare + AEIC)
+                "VALUES (@p0, @p1, @p2, @p3, 0, @p4, @p5, @p6, @p7, 0, @p1, 0, 0, @p8, '')", _
+                CheckNo, CheckDate, CheckDate.Year, SSN, Gross, Fed, SS, Medicare, Gross - Fed - SS - Medicare)
     End Sub
 
     ''' <summary>The main screen on the given employee (the first by default), and PayChecks opened on it as the Paychecks button does.</summary>
