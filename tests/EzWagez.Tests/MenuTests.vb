@@ -58,10 +58,19 @@ Public Class MenuTests
                                Form.TextBoxInput.Text = Text
                                Form.btnNext.PerformClick()
                            End Sub
+            Dim NameStep As String = Form.TabPage1.Text
+            NextStep("")
+            Assert.Equal(NameStep, Form.TabPage1.Text)
             NextStep("Pat Doe")
+            NextStep("pat.example.com")
+            Assert.Equal("Your Email Address", Form.TabPage1.Text)
             NextStep("pat@example.com")
             NextStep("pat@example.org")
             Assert.Equal("Please Verify Your Email Address", Form.TabPage1.Text)
+            Form.btnPrev.PerformClick()
+            Assert.Equal("Your Email Address", Form.TabPage1.Text)
+            Assert.Equal("pat@example.com", Form.TextBoxInput.Text)
+            NextStep("pat@example.com")
             NextStep("pat@example.com")
             NextStep("")
             NextStep("")
