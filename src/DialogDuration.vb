@@ -35,8 +35,8 @@ Public Class DialogDuration
                     rdio1stQTR.Checked = True
             End Select
             ' This runs after the Checked changes, so the starting value comes from the toolbar
-            ' button text, not from Tag.
-            QtrSelected = PayChecks.ToolStripButtonDuration.Text
+            ' button text of the PayChecks window that opened the dialog, not from Tag.
+            QtrSelected = CType(Owner, PayChecks).ToolStripButtonDuration.Text
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

@@ -119,7 +119,7 @@ Partial Public Class PayChecks
             Else
                 SelectQtr.Tag = QtrToShow.QtrNo
             End If
-            SelectQtr.ShowDialog()
+            SelectQtr.ShowDialog(Me)
             If SelectQtr.DialogResult = Windows.Forms.DialogResult.OK Then
                 SetQuarter(SelectQtr.QtrSelected)
                 ToolStripButtonDuration.Text = SelectQtr.QtrSelected

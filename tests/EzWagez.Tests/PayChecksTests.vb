@@ -148,6 +148,9 @@ Public Class PayChecksTests
 
         Answering(Sub() Checks.ToolStripButtonDuration.PerformClick(), "1st Quarter>OK")
         Assert.Equal("1st Quarter", Checks.ToolStripButtonDuration.Text)
+        ' OK on the dialog as it opens keeps the quarter shown.
+        Answering(Sub() Checks.ToolStripButtonDuration.PerformClick(), "OK")
+        Assert.Equal("1st Quarter", Checks.ToolStripButtonDuration.Text)
         Assert.Equal("$1,000.00", Checks.lblYTDGross.Text)
         Assert.Equal("$10,500.00", Checks.lblCoGross.Text)
         Assert.True(Checks.ToolStripButton941.Visible)
