@@ -355,9 +355,7 @@ Public Class EzPayroll
             Main.EmployeesDataGridView.Tag = "Current"
             ' The two filters split rows on the Status text. The grid Tag set alongside them is
             ' read by the PayChecks button.
-            ' Mono keeps a position past the end of a list that a filter shortens.
-            If Main.EmployeesBindingSource.Count > 0 Then Main.EmployeesBindingSource.Position = 0
-            Main.EmployeesBindingSource.Filter = "Status='Active'"
+            SetFilter(Main.EmployeesBindingSource, "Status='Active'")
             ' Both items check on click. Unchecking the other keeps only one view checked in the
             ' menu.
             FormerEmployeesToolStripMenuItem.Checked = False
@@ -372,9 +370,7 @@ Public Class EzPayroll
             Dim newstyle As New Font(Main.EmployeesDataGridView.DefaultCellStyle.Font, FontStyle.Italic)
             Main.EmployeesDataGridView.Tag = "Former"
             Main.EmployeesDataGridView.DefaultCellStyle.Font = newstyle
-            ' Mono keeps a position past the end of a list that a filter shortens.
-            If Main.EmployeesBindingSource.Count > 0 Then Main.EmployeesBindingSource.Position = 0
-            Main.EmployeesBindingSource.Filter = "Status<>'Active'"
+            SetFilter(Main.EmployeesBindingSource, "Status<>'Active'")
             CurrentEmployeesToolStripMenuItem.Checked = False
         Catch ex As Exception
             MsgBox(ex.Message)

@@ -22,9 +22,7 @@ Public Class Form941
                 btnDeposits.Visible = False
                 btnRecord.Text = "Delete"
             Else
-                Forms941BindingSource.AddNew()
-                ' Mono leaves the position where it was; the new row is the last one.
-                Forms941BindingSource.Position = Forms941BindingSource.Count - 1
+                AddCurrentRow(Forms941BindingSource)
             End If
             Calculate941()
 

@@ -80,10 +80,7 @@ Public Class Import
                 ' The target list is empty at this point, so the row just added sits at position
                 ' rowCount. Values are copied by column position, so both tables must have the
                 ' same columns in the same order. A mismatch throws and is reported by the Catch.
-                AllowanceBindingSource.AddNew()
-                ' Mono leaves the position where it was, so the new row is made the current one,
-                ' which the EndEdit below commits.
-                AllowanceBindingSource.Position = rowCount
+                AddCurrentRow(AllowanceBindingSource)
                 row = AllowanceBindingSource1(rowCount).row
                 itemArray = row.ItemArray
                 For index = 0 To itemArray.GetUpperBound(0)
@@ -101,8 +98,7 @@ Public Class Import
             Next
 
             For rowCount As Integer = 0 To SingleDailyBindingSource1.Count - 1
-                SingleDailyBindingSource.AddNew()
-                SingleDailyBindingSource.Position = rowCount
+                AddCurrentRow(SingleDailyBindingSource)
                 row = SingleDailyBindingSource1(rowCount).row
                 itemArray = row.ItemArray
                 ' Starts at 1, so column 0 is not copied and each new local row keeps the column-0
@@ -122,8 +118,7 @@ Public Class Import
             Next
 
             For rowCount As Integer = 0 To SingleWeeklyBindingSource1.Count - 1
-                SingleWeeklyBindingSource.AddNew()
-                SingleWeeklyBindingSource.Position = rowCount
+                AddCurrentRow(SingleWeeklyBindingSource)
                 row = SingleWeeklyBindingSource1(rowCount).row
                 itemArray = row.ItemArray
                 For index = 1 To itemArray.GetUpperBound(0)
@@ -140,8 +135,7 @@ Public Class Import
             Next
 
             For rowCount As Integer = 0 To SingleBiWeeklyBindingSource1.Count - 1
-                SingleBiWeeklyBindingSource.AddNew()
-                SingleBiWeeklyBindingSource.Position = rowCount
+                AddCurrentRow(SingleBiWeeklyBindingSource)
                 row = SingleBiWeeklyBindingSource1(rowCount).row
                 itemArray = row.ItemArray
                 For index = 1 To itemArray.GetUpperBound(0)
@@ -158,8 +152,7 @@ Public Class Import
             Next
 
             For rowCount As Integer = 0 To SingleSemiMonthlyBindingSource1.Count - 1
-                SingleSemiMonthlyBindingSource.AddNew()
-                SingleSemiMonthlyBindingSource.Position = rowCount
+                AddCurrentRow(SingleSemiMonthlyBindingSource)
                 row = SingleSemiMonthlyBindingSource1(rowCount).row
                 itemArray = row.ItemArray
                 For index = 1 To itemArray.GetUpperBound(0)
@@ -176,8 +169,7 @@ Public Class Import
             Next
 
             For rowCount As Integer = 0 To SingleMonthlyBindingSource1.Count - 1
-                SingleMonthlyBindingSource.AddNew()
-                SingleMonthlyBindingSource.Position = rowCount
+                AddCurrentRow(SingleMonthlyBindingSource)
                 row = SingleMonthlyBindingSource1(rowCount).row
                 itemArray = row.ItemArray
                 For index = 1 To itemArray.GetUpperBound(0)
@@ -194,8 +186,7 @@ Public Class Import
             Next
 
             For rowCount As Integer = 0 To MarriedDailyBindingSource1.Count - 1
-                MarriedDailyBindingSource.AddNew()
-                MarriedDailyBindingSource.Position = rowCount
+                AddCurrentRow(MarriedDailyBindingSource)
                 row = MarriedDailyBindingSource1(rowCount).row
                 itemArray = row.ItemArray
                 For index = 1 To itemArray.GetUpperBound(0)
@@ -212,8 +203,7 @@ Public Class Import
             Next
 
             For rowCount As Integer = 0 To MarriedWeeklyBindingSource1.Count - 1
-                MarriedWeeklyBindingSource.AddNew()
-                MarriedWeeklyBindingSource.Position = rowCount
+                AddCurrentRow(MarriedWeeklyBindingSource)
                 row = MarriedWeeklyBindingSource1(rowCount).row
                 itemArray = row.ItemArray
                 For index = 1 To itemArray.GetUpperBound(0)
@@ -230,8 +220,7 @@ Public Class Import
             Next
 
             For rowCount As Integer = 0 To MarriedBiWeeklyBindingSource1.Count - 1
-                MarriedBiWeeklyBindingSource.AddNew()
-                MarriedBiWeeklyBindingSource.Position = rowCount
+                AddCurrentRow(MarriedBiWeeklyBindingSource)
                 row = MarriedBiWeeklyBindingSource1(rowCount).row
                 itemArray = row.ItemArray
                 For index = 1 To itemArray.GetUpperBound(0)
@@ -248,8 +237,7 @@ Public Class Import
             Next
 
             For rowCount As Integer = 0 To MarriedSemiMonthlyBindingSource1.Count - 1
-                MarriedSemiMonthlyBindingSource.AddNew()
-                MarriedSemiMonthlyBindingSource.Position = rowCount
+                AddCurrentRow(MarriedSemiMonthlyBindingSource)
                 row = MarriedSemiMonthlyBindingSource1(rowCount).row
                 itemArray = row.ItemArray
                 For index = 1 To itemArray.GetUpperBound(0)
@@ -266,8 +254,7 @@ Public Class Import
             Next
 
             For rowCount As Integer = 0 To MarriedMonthlyBindingSource1.Count - 1
-                MarriedMonthlyBindingSource.AddNew()
-                MarriedMonthlyBindingSource.Position = rowCount
+                AddCurrentRow(MarriedMonthlyBindingSource)
                 row = MarriedMonthlyBindingSource1(rowCount).row
                 itemArray = row.ItemArray
                 For index = 1 To itemArray.GetUpperBound(0)
@@ -284,8 +271,7 @@ Public Class Import
             Next
 
             For rowCount As Integer = 0 To AEICBindingSource1.Count - 1
-                AEICBindingSource.AddNew()
-                AEICBindingSource.Position = rowCount
+                AddCurrentRow(AEICBindingSource)
                 row = AEICBindingSource1(rowCount).row
                 itemArray = row.ItemArray
                 For index = 1 To itemArray.GetUpperBound(0)
@@ -302,8 +288,7 @@ Public Class Import
             Next
 
             For rowCount As Integer = 0 To AEICPercBindingSource1.Count - 1
-                AEICPercBindingSource.AddNew()
-                AEICPercBindingSource.Position = rowCount
+                AddCurrentRow(AEICPercBindingSource)
                 row = AEICPercBindingSource1(rowCount).row
                 itemArray = row.ItemArray
                 ' Like Allowance, this table copies column 0 as well.

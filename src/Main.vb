@@ -152,9 +152,7 @@ Public Class Main
                 ' removing the current row until the count is zero deletes every check for the
                 ' employee.
                 With Me.WagesBindingSource
-                    ' Mono keeps a position past the end of a list that a filter shortens.
-                    If .Count > 0 Then .Position = 0
-                    .Filter = "EmployeeID='" & EmployeesBindingSource.Current("SSN") & "'"
+                    SetFilter(Me.WagesBindingSource, "EmployeeID='" & EmployeesBindingSource.Current("SSN") & "'")
                     .MoveFirst()
                 End With
                 While Me.WagesBindingSource.Count <> 0
@@ -357,16 +355,13 @@ Public Class Main
     Private Sub NewToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripButton.Click
         Try
 
-            Dim NewEmployee As DataRowView = EmployeesBindingSource.AddNew()
-            ' Mono binds no empty date or flag into a date picker or check box and leaves the
-            ' position where it was, so the new row gets them before it becomes the current one,
-            ' the last.
-            NewEmployee("AEIC") = False
-            NewEmployee("BothSpousesFilingCert") = False
-            NewEmployee("HireDate") = Format(Today, "d")
-            NewEmployee("TerminationDate") = Format(Today, "d")
-            NewEmployee("DOB") = DateAdd(DateInterval.Year, -15, Now())
-            EmployeesBindingSource.Position = EmployeesBindingSource.Count - 1
+            AddCurrentRow(EmployeesBindingSource, Sub(NewEmployee)
+                                                      NewEmployee("AEIC") = False
+                                                      NewEmployee("BothSpousesFilingCert") = False
+                                                      NewEmployee("HireDate") = Format(Today, "d")
+                                                      NewEmployee("TerminationDate") = Format(Today, "d")
+                                                      NewEmployee("DOB") = DateAdd(DateInterval.Year, -15, Now())
+                                                  End Sub)
             ' A new record's birth date starts 15 years before today.
             Me.DOBDateTimePicker.Value = DateAdd(DateInterval.Year, -15, Now())
             ' Index 0 selects "Daily", "Single", "Hourly" and "Active".
@@ -421,13 +416,9 @@ Public Class Main
         Try
             ' With no current employee, the filter EmployeeID='' shows no checks.
             If EmployeesBindingSource.Current Is Nothing Then
-                ' Mono keeps a position past the end of a list that a filter shortens.
-                If Me.WagesBindingSource.Count > 0 Then Me.WagesBindingSource.Position = 0
-                Me.WagesBindingSource.Filter = "EmployeeID=''"
+                SetFilter(Me.WagesBindingSource, "EmployeeID=''")
             Else
-                ' Mono keeps a position past the end of a list that a filter shortens.
-                If WagesBindingSource.Count > 0 Then WagesBindingSource.Position = 0
-                WagesBindingSource.Filter = "EmployeeID='" & EmployeesBindingSource.Current("SSN") & "'"
+                SetFilter(WagesBindingSource, "EmployeeID='" & EmployeesBindingSource.Current("SSN") & "'")
             End If
         Catch ex As Exception
             MsgBox(ex.Message)

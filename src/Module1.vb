@@ -82,6 +82,26 @@ Module Module1
         e.Graphics.DrawImage(pimage, ULCorner)
     End Sub
     ''' <summary>
+    ''' Sets a binding source's filter from its first row: Mono keeps a position past the end of
+    ''' a list that a filter shortens.
+    ''' </summary>
+    Public Sub SetFilter(ByVal Source As BindingSource, ByVal Filter As String)
+        If Source.Count > 0 Then Source.Position = 0
+        Source.Filter = Filter
+    End Sub
+
+    ''' <summary>
+    ''' Adds a row and makes it the current one, as .NET's AddNew does and Mono's does not. Mono
+    ''' binds no empty date or flag into a date picker or check box, so Prepare fills those first.
+    ''' </summary>
+    Public Function AddCurrentRow(ByVal Source As BindingSource, Optional ByVal Prepare As Action(Of DataRowView) = Nothing) As DataRowView
+        Dim Row As DataRowView = Source.AddNew()
+        If Prepare IsNot Nothing Then Prepare(Row)
+        Source.Position = Source.Count - 1
+        Return Row
+    End Function
+
+    ''' <summary>
     ''' Writes the values that a form's bound controls show into their current rows, as .NET does
     ''' when an edit ends and Mono does not. Labels go first, and hidden labels and controls
     ''' hidden on a shown form not at all, so a box that edits a field wins over a label that
@@ -112,10 +132,10 @@ Module Module1
 
     Private Sub CollectBindings(ByVal Parent As Control, ByVal Links As List(Of Binding))
         For Each Child As Control In Parent.Controls
+            Dim Hidden As Boolean = Not Child.Visible AndAlso (TypeOf Child Is Label OrElse Parent.Visible)
             For Each Link As Binding In Child.DataBindings
-                If Link.DataSourceUpdateMode <> DataSourceUpdateMode.Never AndAlso Link.BindingManagerBase IsNot Nothing _
-                    AndAlso Link.BindingManagerBase.Count > 0 AndAlso Link.PropertyName <> "SelectedItem" AndAlso Link.PropertyName <> "Tag" _
-                    AndAlso Not (Not Child.Visible AndAlso (TypeOf Child Is Label OrElse Parent.Visible)) Then Links.Add(Link)
+                If Not Hidden AndAlso Link.DataSourceUpdateMode <> DataSourceUpdateMode.Never AndAlso Link.BindingManagerBase IsNot Nothing _
+                    AndAlso Link.BindingManagerBase.Count > 0 AndAlso Link.PropertyName <> "SelectedItem" AndAlso Link.PropertyName <> "Tag" Then Links.Add(Link)
             Next
             CollectBindings(Child, Links)
         Next

@@ -85,9 +85,7 @@ Partial Public Class PayChecks
         Try
             Me.AEICTableAdapter.Fill(Me.EzWagezDataSet.AEIC)
             Me.EmployeesTableAdapter.Fill(Me.EzWagezDataSet.Employees)
-            ' Mono keeps a position past the end of a list that a filter shortens.
-            If EmployeesBindingSource.Count > 0 Then EmployeesBindingSource.Position = 0
-            EmployeesBindingSource.Filter = Main.EmployeesBindingSource.Filter
+            SetFilter(EmployeesBindingSource, Main.EmployeesBindingSource.Filter)
 
             lstBoxEmployees.Font = Main.EmployeesDataGridView.DefaultCellStyle.Font
             If Main.EmployeesDataGridView.Tag = "Former" Then NewToolStripButton.Enabled = False

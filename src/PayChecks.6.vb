@@ -11,9 +11,7 @@ Partial Public Class PayChecks
             ' The company-wide filter drops the EmployeeID clause, so the loop below sums every
             ' employee's checks in the selected period. The employee filter is saved above and put
             ' back afterward.
-            ' Mono keeps a position past the end of a list that a filter shortens.
-            If WagesBindingSource.Count > 0 Then WagesBindingSource.Position = 0
-            WagesBindingSource.Filter = "CurYear=" & QtrToShow.curYear & " And PayPeriodEnding >= #" & QtrToShow.StartDate & "# And PayPeriodEnding < #" & QtrToShow.EndDate & "#"
+            SetFilter(WagesBindingSource, "CurYear=" & QtrToShow.curYear & " And PayPeriodEnding >= #" & QtrToShow.StartDate & "# And PayPeriodEnding < #" & QtrToShow.EndDate & "#")
             'Compute Company Totals
             For i = 0 To WagesBindingSource.Count - 1
                 ' A DBNull field counts as 0, so a check with missing amounts adds nothing instead
@@ -33,9 +31,7 @@ Partial Public Class PayChecks
             ' This restore must happen before the employee loop, which relies on the
             ' EmployeeID-scoped filter from SetWagesBindingSourceFilter. The YTD figures therefore
             ' cover the selected quarter or year, not always the full year.
-            ' Mono keeps a position past the end of a list that a filter shortens.
-            If WagesBindingSource.Count > 0 Then WagesBindingSource.Position = 0
-            WagesBindingSource.Filter = TempFilter
+            SetFilter(WagesBindingSource, TempFilter)
             'Now Get Employee totals
             For j = 0 To WagesBindingSource.Count - 1
 
@@ -193,9 +189,7 @@ Partial Public Class PayChecks
         Try
             ' This needs a current employee and QtrToShow dates that have already been set. If
             ' Current is Nothing, the resulting exception is caught here.
-            ' Mono keeps a position past the end of a list that a filter shortens.
-            If WagesBindingSource.Count > 0 Then WagesBindingSource.Position = 0
-            WagesBindingSource.Filter = "EmployeeID='" & EmployeesBindingSource.Current("SSN") & "'  And CurYear=" & QtrToShow.curYear & " And PayPeriodEnding >= #" & QtrToShow.StartDate & "# And PayPeriodEnding < #" & QtrToShow.EndDate & "#"
+            SetFilter(WagesBindingSource, "EmployeeID='" & EmployeesBindingSource.Current("SSN") & "'  And CurYear=" & QtrToShow.curYear & " And PayPeriodEnding >= #" & QtrToShow.StartDate & "# And PayPeriodEnding < #" & QtrToShow.EndDate & "#")
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -246,12 +240,10 @@ Partial Public Class PayChecks
 
     Private Sub NewToolStripButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles NewToolStripButton.Click
         Try
-            Dim NewCheck As DataRowView = WagesBindingSource.AddNew()
-            ' Mono binds no empty date into a date picker and leaves the position where it was,
-            ' so the new row gets its dates before it becomes the current one, the last.
-            NewCheck("CheckDate") = Today
-            NewCheck("PayPeriodEnding") = Today
-            WagesBindingSource.Position = WagesBindingSource.Count - 1
+            AddCurrentRow(WagesBindingSource, Sub(NewCheck)
+                                                  NewCheck("CheckDate") = Today
+                                                  NewCheck("PayPeriodEnding") = Today
+                                              End Sub)
             Status = "Creating a New"
             EnableCheck()
 

@@ -13,21 +13,15 @@ Namespace EzWagezDataSetTableAdapters
 
         Private ReadOnly TableName As String
         Private ReadOnly ConnectionString As String
-        Private _clearBeforeFill As Boolean = True
+        Private ReadOnly SelectAll As String
 
         Protected Sub New(ByVal TableName As String, ByVal ConnectionString As String)
             Me.TableName = TableName
             Me.ConnectionString = ConnectionString
+            SelectAll = "SELECT * FROM [" & TableName & "]"
         End Sub
 
-        Public Property ClearBeforeFill() As Boolean
-            Get
-                Return _clearBeforeFill
-            End Get
-            Set(ByVal value As Boolean)
-                _clearBeforeFill = value
-            End Set
-        End Property
+        Public Property ClearBeforeFill As Boolean = True
 
         ''' <summary>
         ''' Reads the table's rows into a copy first and then loads them one by one, so that a form
@@ -37,7 +31,7 @@ Namespace EzWagezDataSetTableAdapters
             If ClearBeforeFill Then dataTable.Clear()
             Dim Rows As DataTable = dataTable.Clone()
             Using Connection As New SqliteConnection(ConnectionString), _
-                  Adapter As New SqliteDataAdapter("SELECT * FROM [" & TableName & "]", Connection)
+                  Adapter As New SqliteDataAdapter(SelectAll, Connection)
                 Adapter.Fill(Rows)
             End Using
             For Each Row As DataRow In Rows.Rows
@@ -48,7 +42,7 @@ Namespace EzWagezDataSetTableAdapters
 
         Public Function Update(ByVal dataTable As DataTable) As Integer
             Using Connection As New SqliteConnection(ConnectionString), _
-                  Adapter As New SqliteDataAdapter("SELECT * FROM [" & TableName & "]", Connection), _
+                  Adapter As New SqliteDataAdapter(SelectAll, Connection), _
                   Builder As New SqliteCommandBuilder(Adapter)
                 Builder.ConflictOption = ConflictOption.OverwriteChanges
                 AddHandler Adapter.RowUpdated, AddressOf KeepNewKey
@@ -72,10 +66,7 @@ Namespace EzWagezDataSetTableAdapters
             Dim Key() As DataColumn = e.Row.Table.PrimaryKey
             If Key.Length <> 1 OrElse Not Key(0).AutoIncrement Then Exit Sub
             Using Command As New SqliteCommand("SELECT last_insert_rowid()", CType(e.Command.Connection, SqliteConnection))
-                Dim WasReadOnly As Boolean = Key(0).ReadOnly
-                Key(0).ReadOnly = False
                 e.Row(Key(0)) = Command.ExecuteScalar()
-                Key(0).ReadOnly = WasReadOnly
             End Using
         End Sub
     End Class
