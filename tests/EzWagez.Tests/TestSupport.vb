@@ -141,7 +141,7 @@ Public Module TestSupport
         AddHandler Clock.Tick, _
             Sub()
                 Try
-                    AnswerWindows(Before, Pending, Answers, Seen, Unexpected)
+                    AnswerWindows(Before, Pending, Seen, Unexpected)
                 Catch ex As Exception
                     Unexpected.Add(ex.Message)
                     For Each Window As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).ToList()
@@ -166,7 +166,7 @@ Public Module TestSupport
         Return Seen
     End Function
 
-    Private Sub AnswerWindows(ByVal Before As HashSet(Of Form), ByVal Pending As Queue(Of String), ByVal Answers() As String, _
+    Private Sub AnswerWindows(ByVal Before As HashSet(Of Form), ByVal Pending As Queue(Of String), _
                               ByVal Seen As List(Of String), ByVal Unexpected As List(Of String))
         For Each Window As Form In Application.OpenForms.Cast(Of Form).ToList()
             If Before.Contains(Window) OrElse Not Window.Visible OrElse Not Window.Modal Then Continue For
@@ -178,8 +178,7 @@ Public Module TestSupport
                 Buttons.Last().PerformClick()
                 Exit For
             End If
-            Seen.Add(Shown)
-            Dim Answer As String = Pending.Dequeue()
+            Dim Answer As String = Pending.Peek()
             Dim Choices() As String = Answer.Split(">"c)
             For Each Choice In Choices.Take(Choices.Length - 1)
                 For Each Item As Control In AllControls(Window)
@@ -189,6 +188,8 @@ Public Module TestSupport
             Next
             Answer = Choices.Last()
             If Answer = "Close()" Then
+                Pending.Dequeue()
+                Seen.Add(Shown)
                 Window.Close()
                 Exit For
             End If
@@ -198,20 +199,16 @@ Public Module TestSupport
                 Answer = Typed(1)
             End If
             Dim Pressed = Buttons.FirstOrDefault(Function(b) b.Text.Replace("&", "") = Answer)
-            If Pressed Is Nothing Then
-                Unexpected.Add("no button " & Answer & " in " & Shown)
-                Buttons.Last().PerformClick()
-                Exit For
-            ElseIf Not Pressed.Visible Then
+            If Pressed IsNot Nothing AndAlso Not Pressed.Visible Then
                 ' The window is still at work: look again at the next tick.
                 Before.Remove(Window)
-                Seen.RemoveAt(Seen.Count - 1)
-                Dim Rest As New List(Of String)(Pending)
-                Pending.Clear()
-                For Each Item In {Answers(Answers.Length - Rest.Count - 1)}.Concat(Rest)
-                    Pending.Enqueue(Item)
-                Next
                 Exit For
+            End If
+            Pending.Dequeue()
+            Seen.Add(Shown)
+            If Pressed Is Nothing Then
+                Unexpected.Add("no button " & Answer & " in " & Shown)
+                Pressed = Buttons.Last()
             End If
             Pressed.PerformClick()
             Exit For
