@@ -83,11 +83,19 @@ Module Module1
     End Sub
     ''' <summary>
     ''' Sets a binding source's filter from its first row: Mono keeps a position past the end of
-    ''' a list that a filter shortens.
+    ''' a list that a filter shortens, and no position at all in an empty list that a filter
+    ''' fills: there the bound controls are told of the rows once the first is current.
     ''' </summary>
     Public Sub SetFilter(ByVal Source As BindingSource, ByVal Filter As String)
-        If Source.Count > 0 Then Source.Position = 0
+        Dim WasEmpty As Boolean = Source.Count = 0
+        If Not WasEmpty Then Source.Position = 0
+        Source.RaiseListChangedEvents = Not WasEmpty
         Source.Filter = Filter
+        If WasEmpty Then
+            Source.RaiseListChangedEvents = True
+            Source.Position = 0
+            Source.ResetBindings(False)
+        End If
     End Sub
 
     ''' <summary>
@@ -110,10 +118,11 @@ Module Module1
     ''' </summary>
     Public Sub PullBoundValues(ByVal Parent As Control)
         Dim Links As New List(Of Binding)
+        Dim Writes As New List(Of Action)
         CollectBindings(Parent, Links)
         For Each Link As Binding In Links.OrderBy(Function(b) If(TypeOf b.Control Is Label, 0, 1))
-            Dim Row As DataRowView = Link.BindingManagerBase.Current
-            Dim Column As DataColumn = Row.Row.Table.Columns(Link.BindingMemberInfo.BindingField)
+            Dim Row As DataRow = CType(Link.BindingManagerBase.Current, DataRowView).Row
+            Dim Column As DataColumn = Row.Table.Columns(Link.BindingMemberInfo.BindingField)
             ' A date picker gives a text column the date as it shows it, and a date column its value.
             If TypeOf Link.Control Is DateTimePicker AndAlso (Link.PropertyName = "Text") <> (Column.DataType Is GetType(String)) Then Continue For
             Dim Value As Object = CallByName(Link.Control, Link.PropertyName, CallType.Get)
@@ -126,8 +135,11 @@ Module Module1
                     Value = Convert.ChangeType(Decimal.Parse(Value, Globalization.NumberStyles.Any), Column.DataType)
                 End If
             End If
-            Row(Column.ColumnName) = Value
+            ' Every value is read before any is written: a written value can move the row out of a
+            ' filtered list, and the controls on to another row.
+            Writes.Add(Sub() Row(Column) = Value)
         Next
+        Writes.ForEach(Sub(Write) Write())
     End Sub
 
     Private Sub CollectBindings(ByVal Parent As Control, ByVal Links As List(Of Binding))

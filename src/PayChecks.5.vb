@@ -128,6 +128,7 @@ Partial Public Class PayChecks
             Dim emptotals As QtrTotals
 
             ListViewAll.Items.Clear()
+            ListViewAll.Groups.Clear()
             ListViewSummary.Items.Clear()
 
             curQtrTotals.Gross = 0

@@ -114,6 +114,25 @@ Public Class EmployeesTests
     End Sub
 
     <Fact>
+    Public Sub StatusAndCityChangedTogetherAreBothStored()
+        FreshStart()
+        AddEmployee("111-22-3333", "Joe", "Day", "Active")
+        Dim Screen As Main = OpenMain()
+        Answering(Sub() Screen.OpenToolStripButton.PerformClick())
+        Type(Screen.CityTextBox, "springfield")
+        Screen.cboStatus.SelectedIndex = 1
+        Screen.DateTimePickerEnd.Value = #12/1/2008#
+        Answering(Sub() Screen.SaveToolStripButton.PerformClick())
+        Dim Stored As DataRow = Query("SELECT City, Status, TerminationDate FROM Employees").Rows(0)
+        Assert.Equal("springfield", Stored("City"))
+        Assert.Equal(Screen.cboStatus.Items(1), Stored("Status"))
+        Assert.Equal(CDate(#12/1/2008#), CDate(Stored("TerminationDate")))
+        Assert.Equal("No Current Employees", Header(Screen))
+        Answering(Sub() EzWagez.My.MyProject.Forms.EzPayroll.FormerEmployeesToolStripMenuItem.PerformClick())
+        Assert.Equal("Joe  Day", Screen.EmployeesBindingSource.Current("FormattedName"))
+    End Sub
+
+    <Fact>
     Public Sub DeleteTakesTheEmployeesChecksWithIt()
         FreshStart()
         AddEmployee("111-11-1111", "Ann", "Lee", "Active")

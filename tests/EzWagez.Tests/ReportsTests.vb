@@ -70,6 +70,16 @@ Public Class ReportsTests
     End Sub
 
     <Fact>
+    Public Sub AllEmployeesStillPrintsEveryCheckOnceACheckIsRecorded()
+        Dim Checks As PayChecks = OpenWithChecks(2, 1)
+        NewCheck(Checks, "5000", "20")
+        Answering(Sub() Checks.btnRecord.PerformClick())
+        Assert.Equal(3, Checks.ListViewAll.Items.Count)
+        ' The title, the header and the three checks, under names printed too light to count.
+        Assert.Equal(5, InkedLines(Pages(Checks, 3)(0)))
+    End Sub
+
+    <Fact>
     Public Sub StateUnemploymentWagesListsEachPaidEmployee()
         Dim Checks As PayChecks = OpenWithChecks(3, 1)
         Assert.Equal(3, Checks.ListViewSummary.Items.Count)

@@ -144,9 +144,6 @@ Public Module TestSupport
                     AnswerWindows(Before, Pending, Seen, Unexpected)
                 Catch ex As Exception
                     Unexpected.Add(ex.Message)
-                    For Each Window As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).ToList()
-                        Window.Close()
-                    Next
                 End Try
             End Sub
         Clock.Start()
@@ -168,6 +165,13 @@ Public Module TestSupport
 
     Private Sub AnswerWindows(ByVal Before As HashSet(Of Form), ByVal Pending As Queue(Of String), _
                               ByVal Seen As List(Of String), ByVal Unexpected As List(Of String))
+        ' Once the test has failed, each tick closes what is left open, so that the test ends.
+        If Unexpected.Count > 0 Then
+            For Each Window As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).ToList()
+                Window.Close()
+            Next
+            Exit Sub
+        End If
         For Each Window As Form In Application.OpenForms.Cast(Of Form).ToList()
             If Before.Contains(Window) OrElse Not Window.Visible OrElse Not Window.Modal Then Continue For
             Before.Add(Window)
