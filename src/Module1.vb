@@ -87,11 +87,12 @@ Module Module1
     ''' fills: there the bound controls are told of the rows once the first is current.
     ''' </summary>
     Public Sub SetFilter(ByVal Source As BindingSource, ByVal Filter As String)
-        Dim WasEmpty As Boolean = Source.Count = 0
-        If Not WasEmpty Then Source.Position = 0
-        Source.RaiseListChangedEvents = Not WasEmpty
-        Source.Filter = Filter
-        If WasEmpty Then
+        If Source.Count > 0 Then
+            Source.Position = 0
+            Source.Filter = Filter
+        Else
+            Source.RaiseListChangedEvents = False
+            Source.Filter = Filter
             Source.RaiseListChangedEvents = True
             Source.Position = 0
             Source.ResetBindings(False)
