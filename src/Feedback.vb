@@ -29,6 +29,8 @@ Public Class Feedback
         Dim brush As New Drawing2D.LinearGradientBrush(rec, color1, color2, mode)
         Dim g As Graphics = Me.CreateGraphics()
         g.FillRectangle(brush, rec)
+        g.Dispose()
+        brush.Dispose()
     End Sub
 
     Private Sub Feedback_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
@@ -129,6 +131,7 @@ Public Class Feedback
                         Dim MyTransMission As New TransmissionForm
                         MyTransMission.Transmission = TransmissionType.Email
                         MyTransMission.ShowDialog()
+                        MyTransMission.Dispose()
                         ' The dialog closes only on this exact server answer. On any other answer
                         ' the user stays on the Comments step and can send again.
                         If MyStat.InternalInfo.ServerAnswer = "Your Email has been sent" Then
