@@ -40,9 +40,9 @@ Public Class Form941
             lblEmpCount.Text = curQtrTotals.NoEmployees
             lblWages.Text = Format(curQtrTotals.Gross + curQtrTotals.Tips, "###,##0.00")
             lblFed.Text = Format(curQtrTotals.Fed, "###,##0.00")
-            lblTaxableSS.Text = Format(curQtrTotals.Gross - curQtrTotals.Tips, "###,##0.00")
+            lblTaxableSS.Text = Format(curQtrTotals.Gross, "###,##0.00")
             lblSSPerc.Text = "X " & curQtrTotals.SSPerc & " = "
-            lblSSTax.Text = Format((curQtrTotals.Gross - curQtrTotals.Tips) * curQtrTotals.SSPerc, "###,##0.00")
+            lblSSTax.Text = Format(curQtrTotals.Gross * curQtrTotals.SSPerc, "###,##0.00")
             lblTaxableTips.Text = Format(curQtrTotals.Tips, "###,##0.00")
             lblSSPerc2.Text = "X " & curQtrTotals.SSPerc & " = "
             lblTipsTax.Text = Format(curQtrTotals.Tips * curQtrTotals.SSPerc, "###,##0.00")
@@ -145,6 +145,7 @@ Public Class Form941
         Dim lineargradientbrush As New LinearGradientBrush(r, Color.SeaShell, Color.GhostWhite, LinearGradientMode.BackwardDiagonal)
 
         e.Graphics.FillRectangle(lineargradientbrush, r)
+        lineargradientbrush.Dispose()
 
     End Sub
 

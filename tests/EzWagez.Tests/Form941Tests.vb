@@ -51,6 +51,20 @@ Public Class Form941Tests
     End Sub
 
     <Fact>
+    Public Sub TipsAreTaxedBesideTheWagesNotTakenFromThem()
+        FreshStart()
+        AddEmployee("111-11-1111", "Ann", "Lee", "Active")
+        AddCheck("111-11-1111", 1, New Date(ThisYear, 2, 1), 1000D)
+        Execute("UPDATE Wages SET Tips = 200")
+        Dim Checks As PayChecks = Nothing
+        Dim Form As Form941 = OpenForm941(Checks)
+        Assert.Equal("1,200.00", Form.lblWages.Text)
+        Assert.Equal("1,000.00", Form.lblTaxableSS.Text)
+        Assert.Equal("124.00", Form.lblSSTax.Text)
+        Assert.Equal("24.80", Form.lblTipsTax.Text)
+    End Sub
+
+    <Fact>
     Public Sub PurgeDeletesThePeriodsChecksAndForms941()
         FreshStart()
         AddEmployee("111-11-1111", "Ann", "Lee", "Active")
