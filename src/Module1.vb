@@ -63,8 +63,10 @@ Module Module1
             SendKeys.Send("%{PRTSC}")
             Application.DoEvents()
             iData = Clipboard.GetDataObject()
+            If pimage IsNot Nothing Then pimage.Dispose()
             pimage = iData.GetData(DataFormats.Bitmap)
             Application.DoEvents()
+            If PD IsNot Nothing Then PD.Dispose()
             PD = New PrintDocument
             PD.PrinterSettings = Settings
             PD.Print()
