@@ -130,6 +130,8 @@ Partial Public Class PayChecks
             ToolStripButton941.Visible = Not ToolStripButtonDuration.Text = "Year"
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            SelectQtr.Dispose()
         End Try
 
     End Sub
@@ -262,6 +264,7 @@ Partial Public Class PayChecks
                 .QtrNo = QtrToShow.curYear & QtrToShow.QtrNo
             End With
             I941.ShowDialog()
+            I941.Dispose()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
