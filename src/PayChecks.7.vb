@@ -35,6 +35,10 @@ Partial Public Class PayChecks
             GroupCount = 0
             GroupItemCount = 0
 
+            If TitleFont IsNot Nothing Then TitleFont.Dispose()
+            If HeaderFont IsNot Nothing Then HeaderFont.Dispose()
+            If GroupFont IsNot Nothing Then GroupFont.Dispose()
+            If PrintFont IsNot Nothing Then PrintFont.Dispose()
             TitleFont = New Font("Century Gothic", 17, FontStyle.Regular)
             HeaderFont = New Font("Courier New", 11, FontStyle.Underline Or FontStyle.Bold)
             GroupFont = New Font("Century Gothic", 14, FontStyle.Italic Or FontStyle.Underline)
@@ -186,7 +190,7 @@ Partial Public Class PayChecks
             TotalLines = ppea.MarginBounds.Height / _
                PrintFont.GetHeight(ppea.Graphics)
 
-            sLine = "Historical Payments for " & EmployeesBindingSource.Current("FormattedName")
+            sLine = "Historical Payments for all Employees"
             ppea.Graphics.DrawString(sLine, TitleFont, Brushes.Black, _
                                      leftMargin + 10, rightMargin - 55, _
                                      New StringFormat())
