@@ -149,19 +149,23 @@ Public Class TransmissionForm
                     Dim webStream As System.IO.Stream = webResponse.GetResponseStream()
                     Dim streamReader As System.IO.StreamReader = New System.IO.StreamReader(webStream)
                     Dim sTransmission As String = streamReader.ReadToEnd()
+                    streamReader.Close()
+                    webResponse.Close()
                     Dim temp1 As Integer = InStr(1, sTransmission, "hoona") + 5
                     Dim temp2 As Integer = InStr(1, sTransmission, "hoonak")
                     MyStat.InternalInfo.ServerAnswer = Mid(sTransmission, temp1, temp2 - temp1)
 
                 Case TransmissionType.Email
 
-                    Dim fullDirAddr As String = "http://www.vendor.example/ApplicationFeedback.php?trialuser=(Business):" & curEmail.Business & "&userid=(Employees):" & curEmail.Employees & "&productid=" & mystat.internalinfo.PID & "&ups=None&email=" & curEmail.Email & "&firstname=" & curEmail.Name & "&lastname=&productname=" & ProductName & ProductVersion & "&comments=" & curEmail.Comments.Text
+                    Dim fullDirAddr As String = "http://www.vendor.example/ApplicationFeedback.php?trialuser=(Business):" & QueryValue(curEmail.Business) & "&userid=(Employees):" & QueryValue(curEmail.Employees) & "&productid=" & mystat.internalinfo.PID & "&ups=None&email=" & QueryValue(curEmail.Email) & "&firstname=" & QueryValue(curEmail.Name) & "&lastname=&productname=" & ProductName & ProductVersion & "&comments=" & QueryValue(curEmail.Comments.Text)
                     Dim uriObject As System.Uri = New System.Uri(fullDirAddr)
                     Dim myRequest As System.Net.WebRequest = System.Net.WebRequest.Create(uriObject)
                     Dim webResponse As System.Net.WebResponse = myRequest.GetResponse()
                     Dim webStream As System.IO.Stream = webResponse.GetResponseStream()
                     Dim streamReader As System.IO.StreamReader = New System.IO.StreamReader(webStream)
                     Dim sTransmission As String = streamReader.ReadToEnd()
+                    streamReader.Close()
+                    webResponse.Close()
 
                     If InStr(sTransmission, "Your E-mail has been successfully sent") > 0 Then
                         MyStat.InternalInfo.ServerAnswer = "Your Email has been sent"
@@ -177,6 +181,8 @@ Public Class TransmissionForm
                     Dim webStream As System.IO.Stream = webResponse.GetResponseStream()
                     Dim streamReader As System.IO.StreamReader = New System.IO.StreamReader(webStream)
                     Dim sTransmission As String = streamReader.ReadToEnd()
+                    streamReader.Close()
+                    webResponse.Close()
 
                     If InStr(sTransmission, "Product Unlocked Successfully") > 0 Then
                         MyStat.InternalInfo.ServerAnswer = "You have Succesfully Unlocked your Product."
@@ -192,17 +198,26 @@ Public Class TransmissionForm
 
     End Sub
 
+    Private Shared Function QueryValue(ByVal value As String) As String
+        Return System.Uri.EscapeDataString(value & "")
+    End Function
+
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         Try
             Timer1.Enabled = False
+            If e.Error IsNot Nothing Then
+                MyStat.InternalInfo.ServerAnswer = e.Error.Message
+            End If
             If IsDate(MyStat.InternalInfo.ServerAnswer) Then
                 Me.Close()
                 Exit Sub
             End If
             'write the info in the clipboard
 
-            Clipboard.Clear()
-            Clipboard.SetText(MyStat.InternalInfo.ServerAnswer)
+            If MyStat.InternalInfo.ServerAnswer <> "" Then
+                Clipboard.Clear()
+                Clipboard.SetText(MyStat.InternalInfo.ServerAnswer)
+            End If
             lblMsg.Text = MyStat.InternalInfo.ServerAnswer
             Dim Answer As String = MyStat.InternalInfo.ServerAnswer
             Select Case Answer

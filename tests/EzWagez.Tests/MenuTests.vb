@@ -77,7 +77,7 @@ Public Class MenuTests
             Assert.Equal("Your Comments/Questions ", Form.TabPage1.Text)
             Form.btnNext.PerformClick()
             Assert.Equal("Your Comments/Questions ", Form.TabPage1.Text)
-            Form.TextBoxComments.Text = "How do I print checks?"
+            Form.TextBoxComments.Text = "How do I print checks & stubs?"
             ' With the site down the message stays unsent and the form open.
             WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:18090/")
             Dim Down = Answering(Sub() Form.btnNext.PerformClick(), "Cancel")
@@ -91,7 +91,7 @@ Public Class MenuTests
             Assert.Contains("Email: pat@example.com", Mail)
             Assert.Contains("Business: (Business):None", Mail)
             Assert.Contains("Employees: (Employees):None Provided", Mail)
-            Assert.Contains("Comments: How do I print checks?", Mail)
+            Assert.Contains("Comments: How do I print checks & stubs?", Mail)
         Finally
             Site.Kill()
             WebRequest.DefaultWebProxy = Nothing
