@@ -102,11 +102,13 @@ Partial Public Class PayChecks
                     New LinearGradientBrush(r, Color.White, _
                     Color.GhostWhite, LinearGradientMode.ForwardDiagonal)
                 e.Graphics.FillRectangle(fill, r)
+                fill.Dispose()
             Else
                 Dim fill As LinearGradientBrush = _
                     New LinearGradientBrush(r, Color.White, _
                     Color.Lavender, LinearGradientMode.Vertical)
                 e.Graphics.FillRectangle(fill, r)
+                fill.Dispose()
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
