@@ -77,18 +77,18 @@ Partial Public Class PayChecks
 
         Dim yPos As Single
         Dim leftMargin As Single
-        Dim rightMargin As Single
+        Dim topMargin As Single
         Dim LineCount, TotalLines As Single
         Dim sLine As String
 
-        Dim stbBatchID As Text.StringBuilder
+        Dim stbLine As Text.StringBuilder
         LineCount = 0
         TotalLines = 0
 
         leftMargin = ppea.MarginBounds.Left
         ' Despite its name this is a y coordinate, 15 below the top margin. With Top = 100, rows
         ' start at 115, the header sits at 95 and the title at 60.
-        rightMargin = ppea.MarginBounds.Top + 15
+        topMargin = ppea.MarginBounds.Top + 15
         sLine = Nothing
 
         Try
@@ -99,15 +99,15 @@ Partial Public Class PayChecks
 
             sLine = "Historical Payments for " & EmployeesBindingSource.Current("FormattedName")
             ppea.Graphics.DrawString(sLine, TitleFont, Brushes.Black, _
-                                     leftMargin + 10, rightMargin - 55, _
+                                     leftMargin + 10, topMargin - 55, _
                                      New StringFormat())
 
 
             ' print Header
-            stbBatchID = New Text.StringBuilder
-            sLine = stbBatchID.Append("Check# ").Append("  Date    ").Append("Hours ").Append("O/T ").Append("Gross Amt   ").Append("Tips    ").Append("Fed Tax   ").Append("SS Tax   ").Append("Med Tax   ").Append("AEIC   ").Append("Net Paid").ToString
+            stbLine = New Text.StringBuilder
+            sLine = stbLine.Append("Check# ").Append("  Date    ").Append("Hours ").Append("O/T ").Append("Gross Amt   ").Append("Tips    ").Append("Fed Tax   ").Append("SS Tax   ").Append("Med Tax   ").Append("AEIC   ").Append("Net Paid").ToString
 
-            yPos = rightMargin
+            yPos = topMargin
             ppea.Graphics.DrawString(sLine, HeaderFont, Brushes.Black, leftMargin, _
                yPos - 20, New StringFormat())
 
@@ -119,15 +119,15 @@ Partial Public Class PayChecks
                     Exit Do
                 End If
 
-                stbBatchID = New Text.StringBuilder
+                stbLine = New Text.StringBuilder
                 sLine = ""
                 ' Columns line up only because Courier New is monospaced: each value is padded to
                 ' a fixed width, so "1234" in the 7-wide check column gets 3 spaces. A value
                 ' longer than its width makes the repeat count negative, Append throws, and the
                 ' page ends in the Catch.
-                sLine = stbBatchID.Append(WagesDataGridView(0, count).Value).Append(" "c, 7 - WagesDataGridView(0, count).Value.ToString.Length).Append(Format(WagesDataGridView(1, count).Value, "MM/dd/yy")).Append(" "c, 11 - Format(WagesDataGridView(1, count).Value, "MM/dd/yy").Length).Append(WagesDataGridView(2, count).Value).Append(" "c, 5 - WagesDataGridView(2, count).Value.ToString.Length).Append(WagesDataGridView(3, count).Value).Append(" "c, 4 - WagesDataGridView(3, count).Value.ToString.Length).Append(FormatCurrency(WagesDataGridView(4, count).Value)).Append(" "c, 11 - FormatCurrency(WagesDataGridView(4, count).Value).ToString.Length).Append(FormatCurrency(WagesDataGridView(5, count).Value)).Append(" "c, 9 - FormatCurrency(WagesDataGridView(5, count).Value).ToString.Length).Append(FormatCurrency(WagesDataGridView(6, count).Value)).Append(" "c, 10 - FormatCurrency(WagesDataGridView(6, count).Value).ToString.Length).Append(FormatCurrency(WagesDataGridView(7, count).Value)).Append(" "c, 9 - FormatCurrency(WagesDataGridView(7, count).Value).ToString.Length).Append(FormatCurrency(WagesDataGridView(8, count).Value)).Append(" "c, 9 - FormatCurrency(WagesDataGridView(8, count).Value).ToString.Length).Append(FormatCurrency(WagesDataGridView(9, count).Value)).Append(" "c, 8 - FormatCurrency(WagesDataGridView(9, count).Value).ToString.Length).Append(FormatCurrency(WagesDataGridView(10, count).Value)).Append(" "c, 11 - FormatCurrency(WagesDataGridView(10, count).Value).ToString.Length).ToString
+                sLine = stbLine.Append(WagesDataGridView(0, count).Value).Append(" "c, 7 - WagesDataGridView(0, count).Value.ToString.Length).Append(Format(WagesDataGridView(1, count).Value, "MM/dd/yy")).Append(" "c, 11 - Format(WagesDataGridView(1, count).Value, "MM/dd/yy").Length).Append(WagesDataGridView(2, count).Value).Append(" "c, 5 - WagesDataGridView(2, count).Value.ToString.Length).Append(WagesDataGridView(3, count).Value).Append(" "c, 4 - WagesDataGridView(3, count).Value.ToString.Length).Append(FormatCurrency(WagesDataGridView(4, count).Value)).Append(" "c, 11 - FormatCurrency(WagesDataGridView(4, count).Value).ToString.Length).Append(FormatCurrency(WagesDataGridView(5, count).Value)).Append(" "c, 9 - FormatCurrency(WagesDataGridView(5, count).Value).ToString.Length).Append(FormatCurrency(WagesDataGridView(6, count).Value)).Append(" "c, 10 - FormatCurrency(WagesDataGridView(6, count).Value).ToString.Length).Append(FormatCurrency(WagesDataGridView(7, count).Value)).Append(" "c, 9 - FormatCurrency(WagesDataGridView(7, count).Value).ToString.Length).Append(FormatCurrency(WagesDataGridView(8, count).Value)).Append(" "c, 9 - FormatCurrency(WagesDataGridView(8, count).Value).ToString.Length).Append(FormatCurrency(WagesDataGridView(9, count).Value)).Append(" "c, 8 - FormatCurrency(WagesDataGridView(9, count).Value).ToString.Length).Append(FormatCurrency(WagesDataGridView(10, count).Value)).Append(" "c, 11 - FormatCurrency(WagesDataGridView(10, count).Value).ToString.Length).ToString
 
-                yPos = rightMargin + LineCount * PrintFont.GetHeight(ppea.Graphics)
+                yPos = topMargin + LineCount * PrintFont.GetHeight(ppea.Graphics)
                 ppea.Graphics.DrawString(sLine, PrintFont, System.Drawing.Brushes.Black, leftMargin, _
                     yPos, New StringFormat())
 
@@ -166,11 +166,11 @@ Partial Public Class PayChecks
 
         Dim yPos As Single
         Dim leftMargin As Single
-        Dim rightMargin As Single
+        Dim topMargin As Single
         Dim LineCount, TotalLines As Single
         Dim sLine As String
 
-        Dim stbBatchID As Text.StringBuilder
+        Dim stbLine As Text.StringBuilder
         ' Single constants are used as Append repeat counts and are converted to Integer there.
         Const PayPeriodLen As Single = 10
         Const CheckDateLen As Single = 10
@@ -181,7 +181,7 @@ Partial Public Class PayChecks
         TotalLines = 0
 
         leftMargin = ppea.MarginBounds.Left
-        rightMargin = ppea.MarginBounds.Top + 15
+        topMargin = ppea.MarginBounds.Top + 15
         sLine = Nothing
 
         Try
@@ -192,15 +192,15 @@ Partial Public Class PayChecks
 
             sLine = "Historical Payments for all Employees"
             ppea.Graphics.DrawString(sLine, TitleFont, Brushes.Black, _
-                                     leftMargin + 10, rightMargin - 55, _
+                                     leftMargin + 10, topMargin - 55, _
                                      New StringFormat())
 
 
             ' print Header
-            stbBatchID = New Text.StringBuilder
-            sLine = stbBatchID.Append("Check#  ").Append("Period  ").Append("Check Date ").Append("Gross Amt   ").Append("Tips     ").Append("Net Amt").ToString
+            stbLine = New Text.StringBuilder
+            sLine = stbLine.Append("Check#  ").Append("Period  ").Append("Check Date ").Append("Gross Amt   ").Append("Tips     ").Append("Net Amt").ToString
 
-            yPos = rightMargin
+            yPos = topMargin
             ppea.Graphics.DrawString(sLine, HeaderFont, Brushes.Black, leftMargin, _
                yPos - 20, New StringFormat())
 
@@ -213,7 +213,7 @@ Partial Public Class PayChecks
 
                     ' Print Header
                     sLine = ListViewAll.Groups(GroupCount).Header
-                    yPos = rightMargin + LineCount * PrintFont.GetHeight(ppea.Graphics)
+                    yPos = topMargin + LineCount * PrintFont.GetHeight(ppea.Graphics)
                     ppea.Graphics.DrawString(vbCrLf & sLine & vbCrLf, GroupFont, System.Drawing.Brushes.CadetBlue, leftMargin, _
                     yPos, New StringFormat())
                     ' Three lines are reserved for the blank line, the header and the blank line
@@ -228,7 +228,7 @@ Partial Public Class PayChecks
                 ' Test for end of Group
                 If GroupItemCount = ListViewAll.Groups(GroupCount).Items.Count Then
                     sLine = ListViewAll.Groups(GroupCount + 1).Header
-                    yPos = rightMargin + LineCount * PrintFont.GetHeight(ppea.Graphics)
+                    yPos = topMargin + LineCount * PrintFont.GetHeight(ppea.Graphics)
                     ppea.Graphics.DrawString(vbCrLf & sLine & vbCrLf, GroupFont, System.Drawing.Brushes.CadetBlue, leftMargin, _
                     yPos, New StringFormat())
                     LineCount += 3
@@ -236,13 +236,13 @@ Partial Public Class PayChecks
                     GroupItemCount = 0
                 End If
 
-                stbBatchID = New Text.StringBuilder
+                stbLine = New Text.StringBuilder
                 sLine = ""
                 ' Same fixed-width padding as the history report; the +2, -2 and -1 adjust the
                 ' gross, tips and net columns around the constants.
-                sLine = stbBatchID.Append(ListViewAll.Groups(GroupCount).Items(GroupItemCount).Text).Append(" "c, 7 - ListViewAll.Groups(GroupCount).Items(GroupItemCount).Text.Length).Append(ListViewAll.Groups(GroupCount).Items(GroupItemCount).SubItems(1).Text).Append(" "c, PayPeriodLen - ListViewAll.Groups(GroupCount).Items(GroupItemCount).SubItems(1).Text.Length).Append(ListViewAll.Groups(GroupCount).Items(GroupItemCount).SubItems(2).Text).Append(" "c, CheckDateLen - ListViewAll.Groups(GroupCount).Items(GroupItemCount).SubItems(2).Text.Length).Append(ListViewAll.Groups(GroupCount).Items(GroupItemCount).SubItems(3).Text).Append(" "c, GrossAmountLen + 2 - ListViewAll.Groups(GroupCount).Items(GroupItemCount).SubItems(3).Text.Length).Append(ListViewAll.Groups(GroupCount).Items(GroupItemCount).SubItems(4).Text).Append(" "c, TipAmountLen - 2 - ListViewAll.Groups(GroupCount).Items(GroupItemCount).SubItems(4).Text.Length).Append(ListViewAll.Groups(GroupCount).Items(GroupItemCount).SubItems(5).Text).Append(" "c, NetAmountLen - 1 - ListViewAll.Groups(GroupCount).Items(GroupItemCount).SubItems(5).Text.Length).ToString
+                sLine = stbLine.Append(ListViewAll.Groups(GroupCount).Items(GroupItemCount).Text).Append(" "c, 7 - ListViewAll.Groups(GroupCount).Items(GroupItemCount).Text.Length).Append(ListViewAll.Groups(GroupCount).Items(GroupItemCount).SubItems(1).Text).Append(" "c, PayPeriodLen - ListViewAll.Groups(GroupCount).Items(GroupItemCount).SubItems(1).Text.Length).Append(ListViewAll.Groups(GroupCount).Items(GroupItemCount).SubItems(2).Text).Append(" "c, CheckDateLen - ListViewAll.Groups(GroupCount).Items(GroupItemCount).SubItems(2).Text.Length).Append(ListViewAll.Groups(GroupCount).Items(GroupItemCount).SubItems(3).Text).Append(" "c, GrossAmountLen + 2 - ListViewAll.Groups(GroupCount).Items(GroupItemCount).SubItems(3).Text.Length).Append(ListViewAll.Groups(GroupCount).Items(GroupItemCount).SubItems(4).Text).Append(" "c, TipAmountLen - 2 - ListViewAll.Groups(GroupCount).Items(GroupItemCount).SubItems(4).Text.Length).Append(ListViewAll.Groups(GroupCount).Items(GroupItemCount).SubItems(5).Text).Append(" "c, NetAmountLen - 1 - ListViewAll.Groups(GroupCount).Items(GroupItemCount).SubItems(5).Text.Length).ToString
 
-                yPos = rightMargin + LineCount * PrintFont.GetHeight(ppea.Graphics)
+                yPos = topMargin + LineCount * PrintFont.GetHeight(ppea.Graphics)
                 ppea.Graphics.DrawString(sLine, PrintFont, System.Drawing.Brushes.Black, leftMargin, _
                     yPos, New StringFormat())
                 count += 1
@@ -280,16 +280,16 @@ Partial Public Class PayChecks
 
         Dim yPos As Single
         Dim leftMargin As Single
-        Dim rightMargin As Single
+        Dim topMargin As Single
         Dim LineCount, TotalLines As Single
         Dim sLine As String
 
-        Dim stbBatchID As Text.StringBuilder
+        Dim stbLine As Text.StringBuilder
         LineCount = 0
         TotalLines = 0
 
         leftMargin = ppea.MarginBounds.Left
-        rightMargin = ppea.MarginBounds.Top + 15
+        topMargin = ppea.MarginBounds.Top + 15
         sLine = Nothing
 
         Try
@@ -300,16 +300,16 @@ Partial Public Class PayChecks
 
             sLine = "State Unemployment Wages for Qtr " & QtrToShow.QtrNo & ", " & QtrToShow.curYear
             ppea.Graphics.DrawString(sLine, TitleFont, Brushes.Black, _
-                                     leftMargin + 10, rightMargin - 55, _
+                                     leftMargin + 10, topMargin - 55, _
                                      New StringFormat())
 
 
             ' print Header
-            stbBatchID = New Text.StringBuilder
-            sLine = stbBatchID.Append("  SSN          ").Append("Employee (First Middle Last)          ").Append("Gross Wages").ToString
+            stbLine = New Text.StringBuilder
+            sLine = stbLine.Append("  SSN          ").Append("Employee (First Middle Last)          ").Append("Gross Wages").ToString
 
 
-            yPos = rightMargin
+            yPos = topMargin
             ppea.Graphics.DrawString(sLine, HeaderFont, Brushes.Black, leftMargin, _
                yPos - 20, New StringFormat())
 
@@ -318,7 +318,7 @@ Partial Public Class PayChecks
 
                 If count = ListViewSummary.Items.Count Then Exit Do
 
-                stbBatchID = New Text.StringBuilder
+                stbLine = New Text.StringBuilder
                 ' Built from column 3, then column 2 only if it is non-empty, then column 1.
                 ' "Ann", "B", "Lee" gives "Ann B Lee"; with an empty column 2 it gives "Ann  Lee"
                 ' with two spaces.
@@ -326,9 +326,9 @@ Partial Public Class PayChecks
                 sLine = ""
                 ' SSN is padded to 15 and the name to 38. A longer name makes the repeat count
                 ' negative and throws.
-                sLine = stbBatchID.Append(ListViewSummary.Items(count).Text).Append(" "c, 15 - ListViewSummary.Items(count).Text.Length).Append(Name).Append(" "c, 38 - Name.Length).Append(ListViewSummary.Items(count).SubItems(4).Text).ToString
+                sLine = stbLine.Append(ListViewSummary.Items(count).Text).Append(" "c, 15 - ListViewSummary.Items(count).Text.Length).Append(Name).Append(" "c, 38 - Name.Length).Append(ListViewSummary.Items(count).SubItems(4).Text).ToString
 
-                yPos = rightMargin + LineCount * PrintFont.GetHeight(ppea.Graphics)
+                yPos = topMargin + LineCount * PrintFont.GetHeight(ppea.Graphics)
                 ppea.Graphics.DrawString(sLine, PrintFont, System.Drawing.Brushes.Black, leftMargin, _
                     yPos, New StringFormat())
                 count += 1
