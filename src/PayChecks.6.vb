@@ -6,7 +6,7 @@ Partial Public Class PayChecks
             Dim i, j As Integer
             Dim CoFed, CoGross, Cossn, CoAEIC, CoMedicare, CoHours, CoOvertimeHours As Double
             Dim YTDHours, YTDOvertimeHours, YTDGross, YTDFed, YTDSS, YTDAEIC, YTDMedicare As Double
-            Dim NetMedicare As Double
+            Dim YTDNet As Double
             Dim TempFilter As String = WagesBindingSource.Filter
             ' The company-wide filter drops the EmployeeID clause, so the loop below sums every
             ' employee's checks in the selected period. The employee filter is saved above and put
@@ -46,7 +46,7 @@ Partial Public Class PayChecks
             Next
             ' AEIC does not enter net pay. For example, 1000 gross - 100 Fed - 62 SS - 14.50
             ' Medicare = 823.50.
-            NetMedicare = YTDGross - YTDFed - YTDSS - YTDMedicare
+            YTDNet = YTDGross - YTDFed - YTDSS - YTDMedicare
             'Display Employee Totals
             lblYTDHours.Text = YTDHours
             lblYTDOvertimeHours.Text = YTDOvertimeHours
@@ -54,7 +54,7 @@ Partial Public Class PayChecks
             lblYTDFed.Text = FormatCurrency(YTDFed)
             lblYTDSS.Text = FormatCurrency(YTDSS)
             lblYTDMedicare.Text = FormatCurrency(YTDMedicare)
-            lblYTDNet.Text = FormatCurrency(NetMedicare)
+            lblYTDNet.Text = FormatCurrency(YTDNet)
             lblYTDAEIC.Text = FormatCurrency(YTDAEIC)
             'display Company total
             lblCoHours.Text = CoHours
@@ -82,14 +82,14 @@ Partial Public Class PayChecks
         End Try
     End Sub
     Private Sub SelectaYear()
-        Dim yeasr As New DialogYears()
+        Dim SelectYear As New DialogYears()
         Try
-            yeasr.Tag = ToolStripButtonYear.Text
-            yeasr.ShowDialog()
+            SelectYear.Tag = ToolStripButtonYear.Text
+            SelectYear.ShowDialog()
 
-            If yeasr.SelectedYear > 0 Then
-                ToolStripButtonYear.Text = yeasr.SelectedYear
-                QtrToShow.curYear = yeasr.SelectedYear
+            If SelectYear.SelectedYear > 0 Then
+                ToolStripButtonYear.Text = SelectYear.SelectedYear
+                QtrToShow.curYear = SelectYear.SelectedYear
                 ' The dates are recomputed for the new year before the filter is rebuilt.
                 ' Reversing these calls would filter on the old year's range.
                 SetQuarter(ToolStripButtonDuration.Text)
