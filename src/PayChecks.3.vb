@@ -14,24 +14,21 @@ Partial Public Class PayChecks
             End While
             ' Reload Forms941 so the matching below runs against the stored rows.
             Forms941TableAdapter.Fill(EzWagezDataSet.Forms941)
-            Dim dt941 As BindingSource
             Dim i As Integer
             ' In Year view every Form 941 row of that year is removed.
             If ToolStripButtonDuration.Text = "Year" Then
-                dt941 = Forms941BindingSource
-                dt941.MoveFirst()
+                Forms941BindingSource.MoveFirst()
                 ' The upper bound is fixed when the loop starts, so each pass handles exactly one
                 ' row. RemoveCurrent leaves the position on the next row, so only the else branch
                 ' moves forward.
-                For i = 0 To dt941.Count - 1
+                For i = 0 To Forms941BindingSource.Count - 1
                     ' The first four characters of Quarter hold the year.
-                    If CDbl(Strings.Left(dt941.Current("Quarter"), 4)) = QtrToShow.curYear Then
-                        dt941.RemoveCurrent()
+                    If CDbl(Strings.Left(Forms941BindingSource.Current("Quarter"), 4)) = QtrToShow.curYear Then
+                        Forms941BindingSource.RemoveCurrent()
                     Else
-                        dt941.MoveNext()
+                        Forms941BindingSource.MoveNext()
                     End If
                 Next
-                dt941 = Nothing
             Else
                 With Forms941BindingSource
                     .MoveFirst()
