@@ -48,7 +48,7 @@ Public Class EzPayroll
 
     End Sub
 
-    Private Sub MDIParent_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub EzPayroll_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Try
             ' The save prompt depends only on the Tag of the grid on the default Tables instance
             ' being "Modified".

@@ -230,7 +230,7 @@ Public Class Tables
     ''' SS, Medicare and the caps live in the Allowance table, while the AEIC percentages and caps
     ''' live in AEICPerc, so both must be saved.
     ''' </summary>
-    Private Sub ToolStripButton1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButtonSaveAllowance.Click
+    Private Sub ToolStripButtonSaveAllowance_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButtonSaveAllowance.Click
         Try
             PullBoundValues(Me)
             Me.Validate()
