@@ -203,8 +203,9 @@ Public Module TestSupport
                 Answer = Typed(1)
             End If
             Dim Pressed = Buttons.FirstOrDefault(Function(b) b.Text.Replace("&", "") = Answer)
-            If Pressed IsNot Nothing AndAlso Not Pressed.Visible Then
-                ' The window is still at work: look again at the next tick.
+            If (Pressed IsNot Nothing AndAlso Not Pressed.Visible) OrElse Not Buttons.Any(Function(b) b.Visible) Then
+                ' The window is still at work, its answer or every button hidden: look again at
+                ' the next tick.
                 Before.Remove(Window)
                 Exit For
             End If
