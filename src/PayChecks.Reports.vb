@@ -86,7 +86,7 @@ Partial Public Class PayChecks
         TotalLines = 0
 
         leftMargin = ppea.MarginBounds.Left
-        ' Despite its name this is a y coordinate, 15 below the top margin. With Top = 100, rows
+        ' A y coordinate, 15 below the page's top margin. With Top = 100, rows
         ' start at 115, the header sits at 95 and the title at 60.
         topMargin = ppea.MarginBounds.Top + 15
         sLine = Nothing
