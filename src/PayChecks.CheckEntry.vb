@@ -203,14 +203,14 @@ Partial Public Class PayChecks
                     curQtrTotals.NoEmployees += 1
                     ' If the year's gross minus this quarter's wages and tips is still above the
                     ' cap, the whole quarter counts as excess. For example, cap 7000, YearGross
-                    ' 20000 and quarter 5000 gives 15000 > 7000, so 5000 is added.
+                    ' 20000 and quarter 5000 gives 15000 > 7000, so 5000 is added. Otherwise the
+                    ' quarter crosses the cap, and only the year's gross above it is excess.
                     If emptotals.YearGross > AllowanceBindingSource.Current("SutaCAp") Then
                         If emptotals.YearGross - (emptotals.Gross + emptotals.Tips) > _
                                         AllowanceBindingSource.Current("SutaCAp") Then
                             SUTAcap += (emptotals.Gross + emptotals.Tips)
                         Else
-                            SUTAcap += emptotals.YearGross - AllowanceBindingSource.Current("SutaCAp") - _
-                                (emptotals.YearGross - (emptotals.Gross + emptotals.Tips))
+                            SUTAcap += emptotals.YearGross - AllowanceBindingSource.Current("SutaCAp")
                         End If
                     End If
                     curQtrTotals.Gross += emptotals.Gross

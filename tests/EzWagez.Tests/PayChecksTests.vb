@@ -134,6 +134,9 @@ Public Class PayChecksTests
         AddCheck("222-22-2222", 4, New Date(ThisYear - 1, 2, 1), 700D, 70D, 43.4D, 10.15D)
         AddEmployee("333-33-3333", "Cy", "Orr", "Active")
         AddCheck("333-33-3333", 5, New Date(ThisYear, 3, 1), 7500D)
+        AddEmployee("444-44-4444", "Dee", "Fox", "Active")
+        AddCheck("444-44-4444", 6, New Date(ThisYear - 1, 5, 1), 5000D)
+        AddCheck("444-44-4444", 7, New Date(ThisYear - 1, 8, 1), 5000D)
         Dim Checks As PayChecks = OpenPayChecks("111-11-1111")
         Assert.Equal("$1,500.00", Checks.lblYTDGross.Text)
         Assert.Equal("$1,235.25", Checks.lblYTDNet.Text)
@@ -143,7 +146,7 @@ Public Class PayChecksTests
         ' Only Cy's pay passes the 7,000 state unemployment cap, by 500.
         Assert.Equal("$500.00", Checks.lblInExcessOfSutaCap.Text)
         Assert.Equal("$10,500.00", Checks.lblTaxableWages.Text)
-        Assert.Equal(3, Checks.ListViewAll.Groups.Count)
+        Assert.Equal(4, Checks.ListViewAll.Groups.Count)
         Assert.Equal(4, Checks.ListViewAll.Items.Count)
 
         Answering(Sub() Checks.ToolStripButtonDuration.PerformClick(), "1st Quarter>OK")
@@ -158,5 +161,9 @@ Public Class PayChecksTests
         Dim Shown = Answering(Sub() Checks.ToolStripButtonYear.PerformClick(), (ThisYear - 1) & ">OK")
         Assert.Equal(CStr(ThisYear - 1), Checks.ToolStripButtonYear.Text)
         Assert.Equal("$700.00", Checks.lblCoGross.Text)
+        ' Dee's third quarter takes her from 5,000 to 10,000: only the 3,000 above the cap is excess.
+        Answering(Sub() Checks.ToolStripButtonDuration.PerformClick(), "3rd Quarter>OK")
+        Assert.Equal("$3,000.00", Checks.lblInExcessOfSutaCap.Text)
+        Assert.Equal("$2,000.00", Checks.lblTaxableWages.Text)
     End Sub
 End Class
