@@ -62,6 +62,9 @@ Public Class Tables
         Me.MarriedMonthlyTableAdapter.Fill(Me.EzWagezDataSet.MarriedMonthly)
         Me.SingleMonthlyTableAdapter.Fill(Me.EzWagezDataSet.SingleMonthly)
         Me.SingleDailyTableAdapter.Fill(Me.EzWagezDataSet.SingleDaily)
+        ' The detail grid opens on Single Daily, so that table is saved until another is picked.
+        curBindingSource = SingleDailyBindingSource
+        curTableAdapter = SingleDailyTableAdapter
 
     End Sub
 
@@ -134,8 +137,8 @@ Public Class Tables
 
     Friend Sub SaveTableData()
         Try
-            ' Before any row of the table list is entered, curBindingSource is Nothing. The
-            ' resulting exception is shown, and the Allowance update below does not run.
+            ' A cell still open for editing when Save is pressed is committed first.
+            DetailGridView.EndEdit()
             PullBoundValues(Me)
             curBindingSource.EndEdit()
             curTableAdapter.Update(Me.EzWagezDataSet)
@@ -187,7 +190,8 @@ Public Class Tables
     End Sub
 
     Private Sub TextBoxValidated(ByVal sender As Object, ByVal e As System.EventArgs) Handles WeeklyTextBox.Validated, SSCapTextBox.Validated, SemimonthlyTextBox.Validated, MonthlyTextBox.Validated, DailyTextBox.Validated, BiweeklyTextBox.Validated, AEICMarriedCapTextBox.Validated, AEICCapTextBox.Validated, SUTACapTextBox.Validated
-        sender.Text = FormatCurrency(sender.Text)
+        ' A cleared or non-numeric box is left as typed; FormatCurrency would throw on it.
+        If IsNumeric(sender.Text) Then sender.Text = FormatCurrency(sender.Text)
     End Sub
 
     Private Sub txtEICTextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPaymentAmount.TextChanged, txtAmount2.TextChanged, txtAmount1.TextChanged
@@ -198,7 +202,7 @@ Public Class Tables
     End Sub
 
     Private Sub txtEICValidated(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPaymentAmount.Validated, txtAmount2.Validated, txtAmount1.Validated
-        sender.Text = FormatCurrency(sender.Text)
+        If IsNumeric(sender.Text) Then sender.Text = FormatCurrency(sender.Text)
     End Sub
 
     Private Sub lblEICTextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblPaymentAmount.TextChanged, lblAmount2InExcess.TextChanged, lblAmount2.TextChanged, lblAmount1.TextChanged

@@ -14,18 +14,26 @@ Public Class TaxTablesTests
         FreshStart()
         Dim Form As New Tables
         Answering(Sub() Form.Show())
+        ' Saved before any table of the list is picked: the allowance and the Single Daily table shown.
+        Type(Form.WeeklyTextBox, "70")
+        Answering(Sub() EditCell(Form.DetailGridView, 2, 1, "1.5"))
+        Answering(Sub() Form.AllowanceBindingNavigatorSaveItem.PerformClick())
+        Assert.Equal(70D, CDec(Query("SELECT Weekly FROM Allowance").Rows(0)(0)))
+        Assert.Equal(1.5D, CDec(Query("SELECT MinDue FROM SingleDaily WHERE ID = 2").Rows(0)(0)))
+
         Form.WHTablesDataGridView.CurrentCell = Form.WHTablesDataGridView(0, 2)
         Settle()
         Assert.Equal("Single Weekly", Form.lblTableType.Text)
         Assert.Equal(7, Form.DetailGridView.Rows.Count)
-        Answering(Sub() EditCell(Form.DetailGridView, 1, 2, "700"))
+        ' Save is pressed while the edit is still open in its cell.
+        Form.DetailGridView.CurrentCell = Form.DetailGridView(1, 2)
+        Form.DetailGridView.BeginEdit(True)
+        Form.DetailGridView.EditingControl.Text = "700"
+        Answering(Sub() Form.AllowanceBindingNavigatorSaveItem.PerformClick())
         ' The next bracket starts where the edited one now ends.
         Assert.Equal(700D, CDec(Form.DetailGridView(0, 3).Value))
-        Type(Form.WeeklyTextBox, "70")
-        Answering(Sub() Form.AllowanceBindingNavigatorSaveItem.PerformClick())
         Assert.Equal(700D, CDec(Query("SELECT Maximum FROM SingleWeekly WHERE ID = 3").Rows(0)(0)))
         Assert.Equal(700D, CDec(Query("SELECT Minimum FROM SingleWeekly WHERE ID = 4").Rows(0)(0)))
-        Assert.Equal(70D, CDec(Query("SELECT Weekly FROM Allowance").Rows(0)(0)))
 
         Form.AEICDataGridView.CurrentCell = Form.AEICDataGridView(0, 3)
         Type(Form.txtAmount1, "170")
