@@ -2,11 +2,12 @@ Imports Mono.Data.Sqlite
 
 Public Class TaxTablesTests
 
-    Private Shared Sub EditCell(ByVal Grid As DataGridView, ByVal Column As Integer, ByVal Row As Integer, ByVal Text As String)
+    Private Shared Sub EditCell(ByVal Grid As DataGridView, ByVal Column As Integer, ByVal Row As Integer, ByVal Text As String, _
+                                Optional ByVal LeaveOpen As Boolean = False)
         Grid.CurrentCell = Grid(Column, Row)
         Grid.BeginEdit(True)
         Grid.EditingControl.Text = Text
-        Grid.EndEdit()
+        If Not LeaveOpen Then Grid.EndEdit()
     End Sub
 
     <Fact>
@@ -26,9 +27,7 @@ Public Class TaxTablesTests
         Assert.Equal("Single Weekly", Form.lblTableType.Text)
         Assert.Equal(7, Form.DetailGridView.Rows.Count)
         ' Save is pressed while the edit is still open in its cell.
-        Form.DetailGridView.CurrentCell = Form.DetailGridView(1, 2)
-        Form.DetailGridView.BeginEdit(True)
-        Form.DetailGridView.EditingControl.Text = "700"
+        EditCell(Form.DetailGridView, 1, 2, "700", LeaveOpen:=True)
         Answering(Sub() Form.AllowanceBindingNavigatorSaveItem.PerformClick())
         ' The next bracket starts where the edited one now ends.
         Assert.Equal(700D, CDec(Form.DetailGridView(0, 3).Value))
